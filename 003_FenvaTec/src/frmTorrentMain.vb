@@ -1,0 +1,3 @@
+Public Class frmTorrentMain
+
+End Class
