@@ -90,6 +90,8 @@ Public Class http_downloader
                 BytesRead = 0
                 TotalBytesRead = 0
                 streamFile.Close()
+                streamResponse.Close()
+                httpResponse.Close()
             Catch ex
                 ' RaiseEvent
                 RaiseEvent DownloadFailed(DownloadUrlItem, Err.Description)
