@@ -10,6 +10,7 @@ Public Class FileServer
     Public ReadOnly Files As New Dictionary(Of String, String)
     Public ReadOnly Requests As New List(Of String)
     Public Slow As String
+    Public ReadOnly Sending As New ManualResetEvent(False)
     Public ReadOnly Url As String
     Private ReadOnly _listener As New HttpListener
 
@@ -49,6 +50,7 @@ Public Class FileServer
                 For i = 1 To 200
                     c.Response.OutputStream.Write(New Byte(999) {}, 0, 1000)
                     Thread.Sleep(50)
+                    If i = 5 Then Sending.Set()
                 Next
             Else
                 Dim data = Text.Encoding.UTF8.GetBytes(Files(path))
@@ -196,8 +198,16 @@ Public Class UpdaterTests
         Settings(1)
         Updates("big.bin", "2", "after.txt", "2")
         Server.Slow = "big.bin"
-        Dim form = Run(Function(f) f.IsDisposed OrElse (f.updatesListview.Items.Count = 3 AndAlso f.updatesListview.Items(1).ImageIndex = 2 AndAlso f.ProgressBar.Value > 0))
-        form.Close()
+        ' The download runs inside the updater's timer tick, so the close is posted from another
+        ' thread once the server is sending the file.
+        Dim form = RalveDor.My.MyProject.Forms.frmMain
+        Dim closer As New Thread(
+            Sub()
+                Server.Sending.WaitOne()
+                form.BeginInvoke(New Action(AddressOf form.Close))
+            End Sub)
+        closer.Start()
+        Run(Function(f) f.IsDisposed)
         Thread.Sleep(500)
         Assert.DoesNotContain("after.txt", Server.Requests)
         Assert.False(Landed("after.txt"))
