@@ -562,6 +562,18 @@ Public Class frmOptions
         rtbLastfmLog.Text = frmMain.rtbLFL.Text
         rtbLastfmLog.Update()
     End Sub
+    ''' <summary>
+    ''' Stores the user and the password value (never the placeholder), then signs in and shows the log.
+    ''' </summary>
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        My.Settings.LastFMUsr = txtLastfmuser.Text
+        If txtLastfmpass.Text <> "**************" Then My.Settings.LastFMPass = MD5Hash(txtLastfmpass.Text)
+        My.Settings.Save()
+        btnSave.Enabled = False
+        frmMain.LastfmHandshake()
+        frmMain.ScrobblingEnded()
+        CallLastFMlog()
+    End Sub
 #End Region
 #Region "Options - Windows 7"
     Private Sub cbWindows7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbWindows7.CheckedChanged

@@ -91,7 +91,8 @@ namespace VideoLan
                     using (var file = TagLib.File.Create(path))
                         length = (long)file.Properties.Duration.TotalMilliseconds;
                     media = path;
-                    SetState(VlcState.Stopped);
+                    // A new media replaces the old one quietly: no Stopped event.
+                    state = VlcState.Stopped;
                 }
                 catch (Exception)
                 {
