@@ -50,7 +50,7 @@ Partial Public Class frmMain
                 End Try
             End If
         End If
-        Song.UnixTimestampTrackStartedPlaying = GetUnixTimeSpamp(Now)
+        Song.UnixTimestampTrackStartedPlaying = LastfmScrobbler.GetUnixTimeSpamp(Now)
         If String.IsNullOrEmpty(Song.TrackName) Then Song.TrackName = IO.Path.GetFileNameWithoutExtension(FilePath)
         tagPlayer.Text = If(String.IsNullOrEmpty(Song.Artist), Song.TrackName, Song.Artist & " - " & Song.TrackName)
         tagFilename.Text = IO.Path.GetFileName(FilePath)
