@@ -129,7 +129,7 @@ Partial Public Class frmMain
     ''' </summary>
     Public Sub LastfmHandshake()
         LastfmScrobbler.DesSerializarScrobblingCache()
-        LastfmScrobbler.Handshake(My.Settings.LastFMUsr, My.Settings.LastFMPass, HardFailure)
+        LastfmScrobbler.Handshake(My.Settings.LastFMUsr, My.Settings.LastFMPassword, HardFailure)
     End Sub
 
     ''' <summary>

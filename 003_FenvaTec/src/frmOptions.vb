@@ -567,7 +567,7 @@ Public Class frmOptions
     ''' </summary>
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         My.Settings.LastFMUsr = txtLastfmuser.Text
-        If txtLastfmpass.Text <> "**************" Then My.Settings.LastFMPass = MD5Hash(txtLastfmpass.Text)
+        If txtLastfmpass.Text <> "**************" Then My.Settings.LastFMPassword = MD5Hash(txtLastfmpass.Text)
         My.Settings.Save()
         btnSave.Enabled = False
         frmMain.LastfmHandshake()
