@@ -1,0 +1,122 @@
+#!/usr/bin/env python3
+"""Stand-in for the web services the program calls (they can't be reached here).
+
+An HTTP proxy on 127.0.0.1: point clients at it with http_proxy=http://127.0.0.1:PORT (or
+WebRequest.DefaultWebProxy / WebClient.Proxy). It answers by the host of the absolute URL
+it receives, from the HOSTS table below; https (CONNECT) gets 403, unknown hosts 404.
+  api.leoslyrics.com, webservices.lyrdb.com, download.lyrics-mirror.example:
+      the lyric sites of 002_Cyravo's grabbers, answered from lyrics.json beside this file.
+  webstub.local/requests: the request lines received so far, one a line (for tests).
+Usage: python3 stubs/webstub.py PORT   (port 0 picks a free one; the listening line shows it)
+"""
+import hashlib, json, os, signal, sys, threading
+from http.server import BaseHTTPRequestHandler, ThreadingHTTPServer
+from urllib.parse import parse_qs, urlsplit
+from xml.sax.saxutils import escape
+
+with open(os.path.join(os.path.dirname(os.path.abspath(__file__)), "lyrics.json"), encoding="utf-8") as f:
+    SONGS = json.load(f)
+LOG, LOCK = [], threading.Lock()
+
+
+def find(artist, title):
+    """Index of the catalogue song with this artist and title (case-insensitive), or None."""
+    key = (artist.strip().lower(), title.strip().lower())
+    return next((i for i, s in enumerate(SONGS) if (s["artist"].lower(), s["title"].lower()) == key), None)
+
+
+def hid(i):
+    return hashlib.md5(("%s|%s" % (SONGS[i]["artist"], SONGS[i]["title"])).encode()).hexdigest()[:8]
+
+
+def crlf(text):
+    return text.replace("\n", "\r\n")
+
+
+def leoslyrics(path, q):
+    ok = '<response code="0">SUCCESS</response>\r\n'
+    if path == "/api_search.php":  # every song of the artist; exactMatch only for the title asked
+        artist, title = q.get("artist", "").lower(), q.get("songtitle", "").lower()
+        rows = ['<result id="%d" hid="%s" exactMatch="%s"><title>%s</title></result>\r\n'
+                % (i, hid(i), str(s["title"].lower() == title).lower(), escape(s["title"]))
+                for i, s in enumerate(SONGS) if s["artist"].lower() == artist]
+        return 200, "text/xml", "<leoslyrics>\r\n%s<searchResults>\r\n%s</searchResults>\r\n</leoslyrics>" % (ok, "".join(rows))
+    if path == "/api_lyrics.php":
+        i = next((i for i in range(len(SONGS)) if hid(i) == q.get("hid")), None)
+        if i is None:
+            return 200, "text/xml", '<leoslyrics>\r\n<response code="1">NOT FOUND</response>\r\n</leoslyrics>'
+        text = escape(SONGS[i]["lyrics"]).replace("\n", "&#xD;\r\n")
+        return 200, "text/xml", "<leoslyrics>\r\n%s<lyric hid=\"%s\"><text>%s</text></lyric>\r\n</leoslyrics>" % (ok, hid(i), text)
+    return 404, "text/plain", "not found"
+
+
+def lyrdb(path, q):
+    if path == "/lookup.php":  # q=artist|title -> lines "id\artist\title"; empty when none
+        artist, _, title = q.get("q", "").partition("|")
+        i = find(artist, title)
+        return 200, "text/plain", "" if i is None else "%d\\%s\\%s\r\n" % (i, SONGS[i]["artist"], SONGS[i]["title"])
+    if path == "/getlyr.php":
+        i = q.get("q", "")
+        return 200, "text/plain", crlf(SONGS[int(i)]["lyrics"]) if i.isdigit() and int(i) < len(SONGS) else "error:1"
+    return 404, "text/plain", "not found"
+
+
+def lyricsplugin(path, q):
+    if path != "/player/lyrics/":
+        return 404, "text/plain", "not found"
+    i = find(q.get("artist", ""), q.get("title", ""))
+    text = "" if i is None else (SONGS[i]["lyrics"].replace("&", "&amp;").replace('"', "&quot;").replace("\n", "<br />\r\n")
+                                 + '<br />\r\n<a href="http://www.tunerankings.com/" target="_blank">www.tunerankings.com</a>')
+    return 200, "text/html", '<html><body>\r\n<div id="lyrics">%s</div>\r\n</body></html>' % text
+
+
+def requests(path, q):
+    with LOCK:
+        return 200, "text/plain", "".join(line + "\n" for line in LOG)
+
+
+# host -> handler(path, query) returning (status, content type, body); add services here.
+HOSTS = {
+    "api.leoslyrics.com": leoslyrics,
+    "webservices.lyrdb.com": lyrdb,
+    "download.lyrics-mirror.example": lyricsplugin,
+    "webstub.local": requests,
+}
+
+
+class Proxy(BaseHTTPRequestHandler):
+    def do_GET(self):
+        url = urlsplit(self.path)
+        host = (url.hostname or self.headers.get("Host", "").split(":")[0]).lower()
+        if host != "webstub.local":
+            with LOCK:
+                LOG.append("%s %s" % (self.command, self.path))
+        q = {k: v[0] for k, v in parse_qs(url.query).items()}
+        handler = HOSTS.get(host)
+        status, ctype, body = handler(url.path, q) if handler else (404, "text/plain", "unknown host " + host)
+        data = body.encode("utf-8")
+        self.send_response(status)
+        self.send_header("Content-Type", ctype + "; charset=utf-8")
+        self.send_header("Content-Length", str(len(data)))
+        self.end_headers()
+        self.wfile.write(data)
+
+    def do_CONNECT(self):
+        with LOCK:
+            LOG.append("CONNECT " + self.path)
+        self.send_error(403, "https is not served")
+
+
+def main():
+    server = ThreadingHTTPServer(("127.0.0.1", int(sys.argv[1]) if len(sys.argv) > 1 else 8089), Proxy)
+    for sig in (signal.SIGINT, signal.SIGTERM):  # Ctrl-C or kill: close the socket and exit
+        signal.signal(sig, lambda *_: sys.exit(0))
+    print("webstub listening on 127.0.0.1:%d" % server.server_address[1], flush=True)
+    try:
+        server.serve_forever()
+    finally:
+        server.server_close()
+
+
+if __name__ == "__main__":
+    main()
