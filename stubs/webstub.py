@@ -6,6 +6,9 @@ WebRequest.DefaultWebProxy / WebClient.Proxy). It answers by the host of the abs
 it receives, from the HOSTS table below; https (CONNECT) gets 403, unknown hosts 404.
   api.leoslyrics.com, webservices.lyrdb.com, download.lyrics-mirror.example:
       the lyric sites of 002_Cyravo's grabbers, answered from lyrics.json beside this file.
+  update.example: the player's own host, which its connection check asks; answers the latest version.
+  download.example: the player's advert (player.mimg, the blank advert.png beside this file; player.mtext,
+      the address it links to) and its store page.
   webstub.local/requests: the request lines received so far, one a line (for tests).
 Usage: python3 stubs/webstub.py PORT   (port 0 picks a free one; the listening line shows it)
 """
@@ -14,7 +17,8 @@ from http.server import BaseHTTPRequestHandler, ThreadingHTTPServer
 from urllib.parse import parse_qs, urlsplit
 from xml.sax.saxutils import escape
 
-with open(os.path.join(os.path.dirname(os.path.abspath(__file__)), "lyrics.json"), encoding="utf-8") as f:
+HERE = os.path.dirname(os.path.abspath(__file__))
+with open(os.path.join(HERE, "lyrics.json"), encoding="utf-8") as f:
     SONGS = json.load(f)
 LOG, LOCK = [], threading.Lock()
 
@@ -70,6 +74,21 @@ def lyricsplugin(path, q):
     return 200, "text/html", '<html><body>\r\n<div id="lyrics">%s</div>\r\n</body></html>' % text
 
 
+def update(path, q):
+    return (200, "text/plain", "1.0.0.0") if path == "/player/update/version/" else (404, "text/plain", "not found")
+
+
+def download(path, q):
+    if path == "/player/promo/player.mimg":
+        with open(os.path.join(HERE, "advert.png"), "rb") as f:
+            return 200, "image/png", f.read()
+    if path == "/player/promo/player.mtext":
+        return 200, "text/plain", "http://download.example/player/store/"
+    if path == "/player/store/":
+        return 200, "text/html", "<html><body><h1>Player store</h1></body></html>"
+    return 404, "text/plain", "not found"
+
+
 def requests(path, q):
     with LOCK:
         return 200, "text/plain", "".join(line + "\n" for line in LOG)
@@ -80,6 +99,8 @@ HOSTS = {
     "api.leoslyrics.com": leoslyrics,
     "webservices.lyrdb.com": lyrdb,
     "download.lyrics-mirror.example": lyricsplugin,
+    "update.example": update,
+    "download.example": download,
     "webstub.local": requests,
 }
 
@@ -94,12 +115,15 @@ class Proxy(BaseHTTPRequestHandler):
         q = {k: v[0] for k, v in parse_qs(url.query).items()}
         handler = HOSTS.get(host)
         status, ctype, body = handler(url.path, q) if handler else (404, "text/plain", "unknown host " + host)
-        data = body.encode("utf-8")
+        data = body if isinstance(body, bytes) else body.encode("utf-8")
         self.send_response(status)
-        self.send_header("Content-Type", ctype + "; charset=utf-8")
+        self.send_header("Content-Type", ctype if isinstance(body, bytes) else ctype + "; charset=utf-8")
         self.send_header("Content-Length", str(len(data)))
         self.end_headers()
-        self.wfile.write(data)
+        if self.command != "HEAD":
+            self.wfile.write(data)
+
+    do_HEAD = do_GET
 
     def do_CONNECT(self):
         with LOCK:
