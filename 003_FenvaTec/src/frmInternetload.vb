@@ -1,0 +1,2 @@
+Public Class frmInternetload
+End Class
