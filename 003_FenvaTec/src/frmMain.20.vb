@@ -27,9 +27,11 @@ Partial Public Class frmMain
     End Function
 
     ''' <summary>
-    ''' Reads the file's tags, shows the track and its cover art, and plays it.
+    ''' Reads the file's tags, shows the track and its cover art, and plays it. A start switch such as
+    ''' /skipnetcheck, or a missing file, opens nothing; a stream address goes to the engine.
     ''' </summary>
     Public Sub OpnFile(ByVal FilePath As String)
+        If Not IO.File.Exists(FilePath) AndAlso Not FilePath.Contains("://") Then Return
         Try
             InfoTag = TagLib.File.Create(FilePath)
         Catch ex As Exception
