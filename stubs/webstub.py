@@ -5,7 +5,9 @@ An HTTP proxy on 127.0.0.1: point clients at it with http_proxy=http://127.0.0.1
 WebRequest.DefaultWebProxy / WebClient.Proxy). It answers by the host of the absolute URL
 it receives, from the HOSTS table below; https (CONNECT) gets 403, unknown hosts 404.
   api.leoslyrics.com, webservices.lyrdb.com, download.lyrics-mirror.example:
-      the lyric sites of 002_Cyravo's grabbers, answered from lyrics.json beside this file.
+      the lyric sites of 002_Cyravo's grabbers, answered from lyrics.json beside this file (a song with
+      "sites" is only on those). webservices.lyrdb.com also answers the player's own "LYRDB" branch.
+  www.wowlyrics.example: WowLyricsGrabber's site, the lyrics as plain text ("" when none), from lyrics.json.
   update.example: the player's own host, which its connection check asks; answers the latest version.
   download.example: the player's advert (player.mimg, the blank advert.png beside this file; player.mtext,
       the address it links to) and its store page.
@@ -21,12 +23,17 @@ HERE = os.path.dirname(os.path.abspath(__file__))
 with open(os.path.join(HERE, "lyrics.json"), encoding="utf-8") as f:
     SONGS = json.load(f)
 LOG, LOCK = [], threading.Lock()
+RAW = threading.local()  # .query: the undecoded query of the request this thread answers
 
 
-def find(artist, title):
-    """Index of the catalogue song with this artist and title (case-insensitive), or None."""
+def on(site, s):
+    return site in s.get("sites", [site])
+
+
+def find(artist, title, site):
+    """Index of the catalogue song with this artist and title (case-insensitive) on site, or None."""
     key = (artist.strip().lower(), title.strip().lower())
-    return next((i for i, s in enumerate(SONGS) if (s["artist"].lower(), s["title"].lower()) == key), None)
+    return next((i for i, s in enumerate(SONGS) if (s["artist"].lower(), s["title"].lower()) == key and on(site, s)), None)
 
 
 def hid(i):
@@ -43,7 +50,7 @@ def leoslyrics(path, q):
         artist, title = q.get("artist", "").lower(), q.get("songtitle", "").lower()
         rows = ['<result id="%d" hid="%s" exactMatch="%s"><title>%s</title></result>\r\n'
                 % (i, hid(i), str(s["title"].lower() == title).lower(), escape(s["title"]))
-                for i, s in enumerate(SONGS) if s["artist"].lower() == artist]
+                for i, s in enumerate(SONGS) if s["artist"].lower() == artist and on("leoslyrics", s)]
         return 200, "text/xml", "<leoslyrics>\r\n%s<searchResults>\r\n%s</searchResults>\r\n</leoslyrics>" % (ok, "".join(rows))
     if path == "/api_lyrics.php":
         i = next((i for i in range(len(SONGS)) if hid(i) == q.get("hid")), None)
@@ -55,23 +62,37 @@ def leoslyrics(path, q):
 
 
 def lyrdb(path, q):
+    # Two readers: LyrDBGrabber takes a getlyr reply whole (trimming whitespace), the player's "LYRDB"
+    # branch cuts it at its last "<", so no one reply reads right in both. They differ only in the
+    # lookup: the grabber form-encodes artist and title (a space comes as "+"), the branch sends them
+    # as they are (a space comes as "%20"). The branch gets ids ending in "t", whose lyrics end with
+    # a "<br />" tag; artist and title without a space look the same from both and get the plain ids.
     if path == "/lookup.php":  # q=artist|title -> lines "id\artist\title"; empty when none
         artist, _, title = q.get("q", "").partition("|")
-        i = find(artist, title)
-        return 200, "text/plain", "" if i is None else "%d\\%s\\%s\r\n" % (i, SONGS[i]["artist"], SONGS[i]["title"])
+        i, t = find(artist, title, "lyrdb"), "t" if "%20" in RAW.query else ""
+        return 200, "text/plain", "" if i is None else "%d%s\\%s\\%s\r\n" % (i, t, SONGS[i]["artist"], SONGS[i]["title"])
     if path == "/getlyr.php":
-        i = q.get("q", "")
-        return 200, "text/plain", crlf(SONGS[int(i)]["lyrics"]) if i.isdigit() and int(i) < len(SONGS) else "error:1"
+        i, t = q.get("q", "").rstrip("t"), q.get("q", "").endswith("t")
+        if not i.isdigit() or int(i) >= len(SONGS):
+            return 200, "text/plain", "error:1"
+        return 200, "text/plain", crlf(SONGS[int(i)]["lyrics"]) + ("\r\n<br />" if t else "")
     return 404, "text/plain", "not found"
 
 
 def lyricsplugin(path, q):
     if path != "/player/lyrics/":
         return 404, "text/plain", "not found"
-    i = find(q.get("artist", ""), q.get("title", ""))
+    i = find(q.get("artist", ""), q.get("title", ""), "lyricsplugin")
     text = "" if i is None else (SONGS[i]["lyrics"].replace("&", "&amp;").replace('"', "&quot;").replace("\n", "<br />\r\n")
                                  + '<br />\r\n<a href="http://www.tunerankings.com/" target="_blank">www.tunerankings.com</a>')
     return 200, "text/html", '<html><body>\r\n<div id="lyrics">%s</div>\r\n</body></html>' % text
+
+
+def wowlyrics(path, q):
+    if path != "/lyrics.php":
+        return 404, "text/plain", "not found"
+    i = find(q.get("artist", ""), q.get("title", ""), "wowlyrics")
+    return 200, "text/plain", "" if i is None else crlf(SONGS[i]["lyrics"])
 
 
 def update(path, q):
@@ -99,6 +120,7 @@ HOSTS = {
     "api.leoslyrics.com": leoslyrics,
     "webservices.lyrdb.com": lyrdb,
     "download.lyrics-mirror.example": lyricsplugin,
+    "www.wowlyrics.example": wowlyrics,
     "update.example": update,
     "download.example": download,
     "webstub.local": requests,
@@ -112,7 +134,7 @@ class Proxy(BaseHTTPRequestHandler):
         if host != "webstub.local":
             with LOCK:
                 LOG.append("%s %s" % (self.command, self.path))
-        q = {k: v[0] for k, v in parse_qs(url.query).items()}
+        q, RAW.query = {k: v[0] for k, v in parse_qs(url.query).items()}, url.query
         handler = HOSTS.get(host)
         status, ctype, body = handler(url.path, q) if handler else (404, "text/plain", "unknown host " + host)
         data = body if isinstance(body, bytes) else body.encode("utf-8")
