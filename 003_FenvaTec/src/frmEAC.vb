@@ -97,7 +97,7 @@ Public Class frmEAC
 
     Private Sub frmEAC_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If My.Application.CommandLineArgs.Contains("/eac") Then 'If we were started by the /eac switch, exit when the form closes...
-            frmMain.Close()
+            Application.Exit() ' not frmMain.Close(): Mono ignores Close on the disabled main form
         End If
     End Sub
     ''' <summary>

@@ -94,18 +94,19 @@ Partial Public Class frmMain
 
         SetTheme(False)
         ' The main form stays loaded but hidden and disabled while the other form is shown.
+        ' ShowInTaskbar goes before Minimized: Mono recreates a minimized window for it and, with no window manager, waits forever.
         If My.Application.CommandLineArgs.Contains("/eac") Then
             niControl.Visible = False
-            Me.WindowState = FormWindowState.Minimized
             Me.ShowInTaskbar = False
+            Me.WindowState = FormWindowState.Minimized
             Me.Enabled = False
             Me.Visible = False
             frmEAC.Show()
         ElseIf My.Application.CommandLineArgs.Contains("/mmr") Then
             'Disable normal ui
             niControl.Visible = False
-            Me.WindowState = FormWindowState.Minimized
             Me.ShowInTaskbar = False
+            Me.WindowState = FormWindowState.Minimized
             Me.Enabled = False
             Me.Visible = False
             ' Load the mywnmusicfrontend

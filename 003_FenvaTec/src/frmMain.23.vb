@@ -1,0 +1,11 @@
+Partial Public Class frmMain
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Private Sub btnEAC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEAC.Click, niEAC.Click
+        frmEAC.Show()
+    End Sub
+
+    Private Sub btnAudioControlPremium_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAudioControlPremium.Click
+        frmAudioControl.Show()
+    End Sub
+End Class

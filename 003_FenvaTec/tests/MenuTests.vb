@@ -1,0 +1,43 @@
+Imports System.Reflection
+Imports CoreAudio
+
+' Issue 7: the player's remaining menus, tray items and windows, through frmMain's handlers as joined.
+Public Class MenuTests
+    Inherits PlayerTest
+    Implements IClassFixture(Of WebStub)
+    Private ReadOnly Stub As WebStub
+
+    Public Sub New(stub As WebStub)
+        MyBase.New(stub.Url)
+        Me.Stub = stub
+    End Sub
+
+    ' Raises a control's event as the user's action would (OnClick, OnScroll, OnEnter, ...).
+    Private Shared Sub Raise(target As Object, method As String)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+    End Sub
+
+    ' Job 1: the audio control below the main window, the device's volume, Options' stick and on-top.
+    <Fact>
+    Public Sub AudioControlShowsBelowThePlayerWithTheDeviceVolumeAndSetsIt()
+        FenvaTec.My.MySettings.Default.EACStick = True
+        FenvaTec.My.MySettings.Default.EacOnTop = True
+        FenvaTec.My.MySettings.Default.Save()
+        Dim device = New MMDeviceEnumerator().GetDefaultAudioEndpoint(EDataFlow.eRender, ERole.eMultimedia)
+        device.AudioEndpointVolume.MasterVolumeLevelScalar = 0.37F
+        Dim form = Start()
+        form.niEAC.PerformClick()
+        Dim eac = FenvaTec.My.MyProject.Forms.frmEAC
+        Dim slider = CType(eac.Controls.Find("tbMaster", True)(0), TrackBar)
+        Assert.True(eac.Visible AndAlso eac.TopMost)
+        Assert.Equal(37, slider.Value)
+        Assert.True(Pump(Function() eac.Location = New Point(form.Left + 5, form.Bottom + 10)))
+        slider.Value = 80
+        Raise(slider, "OnScroll")
+        Assert.Equal(0.8F, device.AudioEndpointVolume.MasterVolumeLevelScalar)
+        form.Location = New Point(120, 70)
+        Assert.True(Pump(Function() eac.Location = New Point(125, form.Bottom + 10)))
+        form.btnAudioControlPremium.PerformClick()
+        Assert.True(FenvaTec.My.MyProject.Forms.frmAudioControl.Visible)
+    End Sub
+End Class
