@@ -8,4 +8,8 @@ Partial Public Class frmMain
     Private Sub btnAudioControlPremium_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAudioControlPremium.Click
         frmAudioControl.Show()
     End Sub
+
+    Private Sub ActivatePremiumToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActivatePremiumToolStripMenuItem.Click
+        frmPremium.ShowDialog()
+    End Sub
 End Class

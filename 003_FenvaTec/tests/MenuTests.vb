@@ -17,6 +17,20 @@ Public Class MenuTests
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
     End Sub
 
+    ' Runs check on the open window that match finds once it shows (a modal dialog's loop running), then closes it.
+    Private Shared Sub WhenShown(match As Func(Of Form, Boolean), check As Action(Of Form))
+        Dim timer As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                Dim window = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso match(f))
+                If window Is Nothing Then Return
+                timer.Dispose()
+                check(window)
+                window.Close()
+            End Sub
+        timer.Start()
+    End Sub
+
     ' Job 1: the audio control below the main window, the device's volume, Options' stick and on-top.
     <Fact>
     Public Sub AudioControlShowsBelowThePlayerWithTheDeviceVolumeAndSetsIt()
@@ -39,5 +53,21 @@ Public Class MenuTests
         Assert.True(Pump(Function() eac.Location = New Point(125, form.Bottom + 10)))
         form.btnAudioControlPremium.PerformClick()
         Assert.True(FenvaTec.My.MyProject.Forms.frmAudioControl.Visible)
+    End Sub
+
+    ' Job 2: the key goes to the licence server, whose stand-in refuses every https connection.
+    <Fact>
+    Public Sub ActivatePremiumAsksTheLicenceServerWhichRefuses()
+        Dim form = Start()
+        Dim refused As Exception = Nothing
+        WhenShown(Function(f) TypeOf f Is FenvaTec.frmPremium,
+                  Sub(f)
+                      Dim premium = CType(f, FenvaTec.frmPremium)
+                      premium.tbKey.Text = "ABCD-1234"
+                      refused = Record.Exception(Sub() premium.OK.PerformClick())
+                  End Sub)
+        form.ActivatePremiumToolStripMenuItem.PerformClick()
+        Assert.IsType(Of Net.WebException)(refused)
+        Assert.Contains("CONNECT licensing.example:443", Stub.Requests())
     End Sub
 End Class
