@@ -9,6 +9,7 @@ it receives, from the HOSTS table below; https (CONNECT) gets 403, unknown hosts
   update.example: the player's own host, which its connection check asks; answers the latest version.
   download.example: the player's advert (player.mimg, the blank advert.png beside this file; player.mtext,
       the address it links to) and its store page.
+  speedtest.example/1024.stf: 1024 KB of zero bytes, which the player's Internet Speed check times.
   webstub.local/requests: the request lines received so far, one a line (for tests).
 Usage: python3 stubs/webstub.py PORT   (port 0 picks a free one; the listening line shows it)
 """
@@ -89,6 +90,10 @@ def download(path, q):
     return 404, "text/plain", "not found"
 
 
+def speedtest(path, q):
+    return (200, "application/octet-stream", bytes(1024 * 1024)) if path == "/1024.stf" else (404, "text/plain", "not found")
+
+
 def requests(path, q):
     with LOCK:
         return 200, "text/plain", "".join(line + "\n" for line in LOG)
@@ -101,6 +106,7 @@ HOSTS = {
     "download.lyrics-mirror.example": lyricsplugin,
     "update.example": update,
     "download.example": download,
+    "speedtest.example": speedtest,
     "webstub.local": requests,
 }
 

@@ -12,4 +12,8 @@ Partial Public Class frmMain
     Private Sub ActivatePremiumToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActivatePremiumToolStripMenuItem.Click
         frmPremium.ShowDialog()
     End Sub
+
+    Private Sub btnInternetSpeed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInternetSpeed.Click, niInternetSpeed.Click
+        MessageBox.Show(MeasureDownloadSpeed(), "Check Internet Speed")
+    End Sub
 End Class

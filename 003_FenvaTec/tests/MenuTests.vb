@@ -70,4 +70,24 @@ Public Class MenuTests
         Assert.IsType(Of Net.WebException)(refused)
         Assert.Contains("CONNECT licensing.example:443", Stub.Requests())
     End Sub
+
+    ' Job 3: the connection check on its own thread, and the speed from the stand-in's 1024 KB file.
+    <Fact>
+    Public Sub InternetCheckAndSpeedShowTheirResults()
+        Dim form = Start()
+        form.btnInternetCheck.PerformClick()
+        Dim check As FenvaTec.frmNetCheck = Nothing
+        Assert.True(Pump(Function()
+                             check = Application.OpenForms.OfType(Of FenvaTec.frmNetCheck)().FirstOrDefault(Function(f) f.Visible)
+                             Return check IsNot Nothing
+                         End Function))
+        Assert.Equal("Connected", check.lblStatus.Text)
+        check.Invoke(New MethodInvoker(AddressOf check.Close))
+        Dim shown As String = Nothing
+        WhenShown(Function(f) f.GetType().Name = "MessageBoxForm",
+                  Sub(f) shown = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+        form.niInternetSpeed.PerformClick()
+        Assert.Matches("^1mb download: \t\d+ secs \(.+secs\)\r\nDownload rate: \t\d+ kb/sec$", shown)
+        Assert.Contains("GET http://speedtest.example/1024.stf", Stub.Requests())
+    End Sub
 End Class
