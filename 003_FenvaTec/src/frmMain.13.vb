@@ -458,8 +458,10 @@ Partial Public Class frmMain
         Try
             Dim updateProcess As New Process()
             ' A relative working directory is resolved against the current directory.
-            updateProcess.StartInfo.WorkingDirectory = "updater\"
-            updateProcess.StartInfo.FileName = "RalveDorr.exe"
+            ' No trailing backslash and a full file path: Mono neither maps a backslash in the working
+            ' directory nor looks there for the file, as Windows' shell does.
+            updateProcess.StartInfo.WorkingDirectory = "updater"
+            updateProcess.StartInfo.FileName = IO.Path.GetFullPath("updater\RalveDor.exe")
             updateProcess.Start()
             ' Close runs only if Start did not throw. On failure the form stays open and shows the
             ' error.

@@ -90,4 +90,24 @@ Public Class MenuTests
         Assert.Matches("^1mb download: \t\d+ secs \(.+secs\)\r\nDownload rate: \t\d+ kb/sec$", shown)
         Assert.Contains("GET http://speedtest.example/1024.stf", Stub.Requests())
     End Sub
+
+    ' Job 4: Updates starts updater/RalveDor.exe beside the player, in its folder, and closes the player
+    ' (a script stands in for the updater here, so that its start can be seen).
+    <Fact>
+    Public Sub UpdatesStartsTheUpdaterInItsFolderAndClosesThePlayer()
+        Dim form = Start()
+        Dim dir = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        Dim updater = Path.Combine(dir, "updater", "RalveDor.exe")
+        Directory.CreateDirectory(Path.GetDirectoryName(updater))
+        File.WriteAllText(updater, "#!/bin/sh" & vbLf & "pwd > " & dir & "/started" & vbLf)
+        Process.Start("chmod", "+x " & updater).WaitForExit()
+        Dim before = Environment.CurrentDirectory
+        Environment.CurrentDirectory = dir
+        form.btnUpdates.PerformClick()
+        Environment.CurrentDirectory = before
+        Assert.True(Pump(Function() File.Exists(dir & "/started")))
+        Assert.Equal(Path.GetDirectoryName(updater), File.ReadAllText(dir & "/started").Trim())
+        Assert.True(form.IsDisposed)
+        Directory.Delete(dir, True)
+    End Sub
 End Class
