@@ -312,6 +312,8 @@ Partial Public Class frmMain
                         TaskbarManager.Instance.SetProgressState(TaskbarProgressBarState.NoProgress, Me.Handle)
                         TaskbarManager.Instance.SetOverlayIcon(Me.Handle, Nothing, Nothing)
                     End If
+                    ' Open Folder: the folder's next file at the end of each.
+                    If PlayFolder AndAlso e.NewState = VideoLan.VlcState.Ended Then PlayNextInFolder()
                 ' Error and Buffering leave the controls as they are.
                 Case VideoLan.VlcState.Error, VideoLan.VlcState.Buffering
                 Case VideoLan.VlcState.Playing
@@ -389,7 +391,7 @@ Partial Public Class frmMain
         frmAbout.ShowDialog()
     End Sub
 
-    Public Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click, niOpen.Click, btnOpenMenu.Click, btnOpenn.Click
+    Public Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click, niOpen.Click, btnOpenMenu.Click, btnOpenn.Click, btnAdvOpenMenu.Click
         Dim AIOResult As Integer = diaOpenFile.ShowDialog
 
         If AIOResult = DialogResult.Cancel Then

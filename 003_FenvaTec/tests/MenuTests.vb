@@ -1,5 +1,6 @@
 Imports System.Reflection
 Imports CoreAudio
+Imports VideoLan
 
 ' Issue 7: the player's remaining menus, tray items and windows, through frmMain's handlers as joined.
 Public Class MenuTests
@@ -109,5 +110,37 @@ Public Class MenuTests
         Assert.Equal(Path.GetDirectoryName(updater), File.ReadAllText(dir & "/started").Trim())
         Assert.True(form.IsDisposed)
         Directory.Delete(dir, True)
+    End Sub
+
+    ' Job 5: Open Folder plays the folder's files in turn; the disc button and Open Network play through the
+    ' engine; Advanced Open (left disabled by the designer) opens the file dialog.
+    <Fact>
+    Public Sub OpenFolderDiscNetworkAndAdvancedOpen()
+        Dim form = Start()
+        Dim dir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+        File.Move(Song(1, title:="One"), Path.Combine(dir, "1.wav"))
+        File.Move(Song(1, title:="Two"), Path.Combine(dir, "2.wav"))
+        form.diaOpenFolder.SelectedPath = dir
+        WhenShown(Function(f) f.Text = "Browse For Folder", Sub(f) f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick())
+        form.btnOpenFolderMenu.PerformClick()
+        Assert.Equal("Mirela Vos - One", form.tagPlayer.Text)
+        Assert.True(Pump(Function() form.tagPlayer.Text = "Mirela Vos - Two" AndAlso form.ctlPlayer.State = VlcState.Playing))
+        Assert.True(Pump(Function() form.ctlPlayer.State = VlcState.Ended))
+        Directory.Delete(dir, True)
+        form.btnOpenDiskN.PerformClick()
+        Assert.True(Pump(Function() form.ctlPlayer.State = VlcState.Playing))
+        WhenShown(Function(f) f.Text = "Open Network",
+                  Sub(f)
+                      f.Controls.OfType(Of TextBox)().First().Text = "http://radio.example/live"
+                      f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                  End Sub)
+        form.btnOpenNetworkMenu.PerformClick()
+        Assert.Equal("live", form.tagFilename.Text)
+        Assert.Equal(VlcState.Playing, form.ctlPlayer.State)
+        Dim fileDialog As Boolean
+        WhenShown(Function(f) f.Text = form.diaOpenFile.Title, Sub(f) fileDialog = True)
+        form.btnAdvOpenMenu.Enabled = True
+        form.btnAdvOpenMenu.PerformClick()
+        Assert.True(fileDialog)
     End Sub
 End Class

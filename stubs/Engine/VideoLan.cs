@@ -1,5 +1,6 @@
 // Stand-in for the VideoLan (libvlc) .NET wrapper: a media engine that plays no sound or picture,
-// but keeps a media's clock (length read with TagLibSharp) and raises its events off the UI thread.
+// but keeps a media's clock (length read with TagLibSharp; a stream or disc address has none) and raises its
+// events off the UI thread.
 using System;
 using System.Collections.Concurrent;
 using System.Diagnostics;
@@ -78,7 +79,8 @@ namespace VideoLan
             get { lock (sync) return length > 0 ? (float)Time / length : 0f; }
         }
 
-        // Opens a file for playing (Play starts it); a file the engine can't read puts it in Error.
+        // Opens a file for playing (Play starts it); a file the engine can't read puts it in Error,
+        // but a stream or disc address plays.
         public void Load(string path)
         {
             lock (sync)
@@ -96,7 +98,9 @@ namespace VideoLan
                 }
                 catch (Exception)
                 {
-                    SetState(VlcState.Error);
+                    // A stream or disc address (http://..., dvd://) plays with no known length.
+                    if (path.Contains("://")) { media = path; state = VlcState.Stopped; }
+                    else SetState(VlcState.Error);
                 }
             }
         }
