@@ -48,4 +48,55 @@ Partial Public Class frmMain
         Dim address As String = InputBox("Network stream address:", "Open Network")
         If address <> "" Then OpnFile(address)
     End Sub
+
+    Private Sub pbAdvert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbAdvert.Click
+        Process.Start(AdvertURL)
+    End Sub
+
+    ''' <summary>
+    ''' The store's page for the playing track.
+    ''' </summary>
+    Private Sub pbBuyNow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbBuyNow.Click
+        Process.Start("http://download.example/player/store/?track=" & Uri.EscapeDataString(tagPlayer.Text))
+    End Sub
+
+    Private Sub btnFeedback_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFeedback.Click, niFeedBack.Click
+        Process.Start("http://download.example/player/feedback/")
+    End Sub
+
+    Private Sub niHelpRemote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles niHelpRemote.Click
+        Process.Start("http://download.example/player/help/remote/")
+    End Sub
+
+    ''' <summary>
+    ''' Searches the video provider chosen in Options for the playing track.
+    ''' </summary>
+    Private Sub tsVideoChoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsVideoChoice.Click
+        Dim search As String
+        Select Case My.Settings.VideoPro
+            Case "YouTube" : search = "http://www.youtube.com/results?search_query="
+            Case "Yahoo Music" : search = "http://music.yahoo.com/search/?p="
+            Case "AOL Music" : search = "http://music.aol.com/search/?q="
+            Case "MTV Video" : search = "http://www.mtv.com/search/?q="
+            Case "last.fm" : search = "http://www.last.fm/search?q="
+            Case Else : Return
+        End Select
+        Process.Start(search & Uri.EscapeDataString(tagPlayer.Text))
+    End Sub
+
+    ''' <summary>
+    ''' Shows the cover large over the window; a click on it gives the window back.
+    ''' </summary>
+    Private Sub tagArt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tagArt.Click, niCoverart.Click, imgCover2.Click
+        imgCover2.Image = tagArt.Image
+        imgCover2.Visible = Not imgCover2.Visible
+        imgCover2.BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' Opens the folder that holds the playing file.
+    ''' </summary>
+    Private Sub tagFilename_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tagFilename.Click
+        If InfoTag IsNot Nothing Then Process.Start(IO.Path.GetDirectoryName(InfoTag.Name))
+    End Sub
 End Class

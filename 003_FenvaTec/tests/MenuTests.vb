@@ -143,4 +143,27 @@ Public Class MenuTests
         form.btnAdvOpenMenu.PerformClick()
         Assert.True(fileDialog)
     End Sub
+
+    ' Job 6: About shows the advert; the cover shows large and a click on it gives the window back; the advert,
+    ' Buy Now, Feedback, Remote Help, the video icon and the file name hand an address or folder to the shell,
+    ' which has no browser or file manager here (Mono throws Win32Exception).
+    <Fact>
+    Public Sub AboutCoverAndTheWebAddresses()
+        Dim form = Start()
+        Dim advert As Image = Nothing
+        WhenShown(Function(f) TypeOf f Is FenvaTec.frmAbout, Sub(f) advert = CType(f, FenvaTec.frmAbout).pbAdvert.Image)
+        form.btnAbout.PerformClick()
+        Assert.Same(form.AdvertImage, advert)
+        Assert.Equal("http://download.example/player/store/", form.AdvertURL)
+        form.OpnFile(Song(30, cover:=True))
+        form.niCoverart.PerformClick()
+        Assert.True(form.imgCover2.Visible)
+        Assert.Same(form.tagArt.Image, form.imgCover2.Image)
+        Raise(form.imgCover2, "OnClick")
+        Assert.False(form.imgCover2.Visible)
+        For Each item As Object In {form.pbAdvert, form.pbBuyNow, form.btnFeedback, form.niFeedBack, form.niHelpRemote, form.tsVideoChoice, form.tagFilename}
+            Dim thrown = Assert.Throws(Of TargetInvocationException)(Sub() Raise(item, "OnClick"))
+            Assert.IsType(Of ComponentModel.Win32Exception)(thrown.InnerException)
+        Next
+    End Sub
 End Class
