@@ -382,7 +382,7 @@ Partial Public Class frmMain
         My.Settings.Save()
     End Sub
 
-    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click, niExit.Click
         Me.Close()
     End Sub
 
@@ -451,7 +451,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub tabLWL_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabPodcasts.Enter
+    Private Sub tabLWL_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabPodcasts.Enter, tabHome.Enter, tabPlayer.Enter, tabYouTube.Enter
         Me.Size = New Size(625, 526)
     End Sub
 

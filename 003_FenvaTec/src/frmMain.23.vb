@@ -99,4 +99,17 @@ Partial Public Class frmMain
     Private Sub tagFilename_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tagFilename.Click
         If InfoTag IsNot Nothing Then Process.Start(IO.Path.GetDirectoryName(InfoTag.Name))
     End Sub
+
+    Private Sub niControl_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles niControl.DoubleClick
+        Me.Show()
+        Me.WindowState = FormWindowState.Normal
+        Me.Activate()
+    End Sub
+
+    ''' <summary>
+    ''' Gives back the compact size that entering the tab took (see tabLWL_Enter).
+    ''' </summary>
+    Private Sub tabYouTube_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabYouTube.Leave
+        Me.Size = New Size(625, 178)
+    End Sub
 End Class

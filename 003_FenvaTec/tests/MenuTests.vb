@@ -166,4 +166,25 @@ Public Class MenuTests
             Assert.IsType(Of ComponentModel.Win32Exception)(thrown.InnerException)
         Next
     End Sub
+
+    ' Job 7: entering the Home, Player and YouTube tabs sizes the window as the Podcasts tab does, leaving YouTube
+    ' gives the size back; the tray icon's double click brings the window back and the tray's Exit closes it.
+    <Fact>
+    Public Sub TabsSizeTheWindowAndTheTrayBringsItBackAndExits()
+        Dim form = Start()
+        For Each page In {form.tabHome, form.tabPlayer, form.tabYouTube}
+            form.Size = New Size(625, 178)
+            Raise(page, "OnEnter")
+            Assert.Equal(New Size(625, 526), form.Size)
+        Next
+        Raise(form.tabYouTube, "OnLeave")
+        Assert.Equal(New Size(625, 178), form.Size)
+        form.WindowState = FormWindowState.Minimized
+        form.Hide()
+        Raise(form.niControl, "OnDoubleClick")
+        Assert.True(form.Visible)
+        Assert.Equal(FormWindowState.Normal, form.WindowState)
+        form.niExit.PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
 End Class
