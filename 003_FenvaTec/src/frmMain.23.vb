@@ -22,6 +22,14 @@ Partial Public Class frmMain
         MessageBox.Show(MeasureDownloadSpeed(), "Check Internet Speed")
     End Sub
 
+    Private Sub btnControlTaskbar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnControlTaskbar.Click
+        frmWinTaskDemo.Show()
+    End Sub
+
+    Private Sub btnMywnplayer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMywnplayer.Click
+        frmMywnMusicStreamer.Show()
+    End Sub
+
     ''' <summary>
     ''' Plays the chosen folder's files in turn, in name order; VlcPlayer_StateChanged starts the next at each end.
     ''' </summary>

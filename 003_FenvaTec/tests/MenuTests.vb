@@ -187,4 +187,22 @@ Public Class MenuTests
         form.niExit.PerformClick()
         Assert.True(form.IsDisposed)
     End Sub
+
+    ' Job 8: Control TaskBar (hidden by the designer) shows frmWinTaskDemo, whose tasks call user32 (Mono has
+    ' no FindWindow); MyWn Radio shows frmMywnMusicStreamer, which plays the typed address.
+    <Fact>
+    Public Sub ControlTaskBarAndMywnRadioShowTheirWindows()
+        Dim form = Start()
+        form.btnControlTaskbar.PerformClick()
+        Dim demo = FenvaTec.My.MyProject.Forms.frmWinTaskDemo
+        Assert.True(demo.Visible)
+        Assert.Equal(21, demo.cboTasks.Items.Count)
+        Assert.Throws(Of EntryPointNotFoundException)(Sub() demo.cboTasks.SelectedIndex = 0)
+        form.btnMywnplayer.PerformClick()
+        Dim radio = FenvaTec.My.MyProject.Forms.frmMywnMusicStreamer
+        radio.txtAddress.Text = "http://radio.example/mywn"
+        radio.btnPlay.PerformClick()
+        Assert.Equal("mywn", form.tagFilename.Text)
+        Assert.Equal(VlcState.Playing, form.ctlPlayer.State)
+    End Sub
 End Class
