@@ -1,5 +1,6 @@
 Imports System.Reflection
 Imports CoreAudio
+Imports Microsoft.WindowsAPICodePack.Taskbar
 Imports VideoLan
 
 ' Issue 7: the player's remaining menus, tray items and windows, through frmMain's handlers as joined.
@@ -204,5 +205,26 @@ Public Class MenuTests
         radio.btnPlay.PerformClick()
         Assert.Equal("mywn", form.tagFilename.Text)
         Assert.Equal(VlcState.Playing, form.ctlPlayer.State)
+    End Sub
+
+    ' Job 9: the Windows 7 thumbnail buttons (Handler), clicked as the taskbar would click them, reach
+    ' btnOpen_Click, btnPlay_Click and btnStop_Click.
+    <Fact>
+    Public Sub ThumbnailButtonsReachOpenPlayAndStop()
+        Dim form = Start()
+        Dim click = Sub(button As ThumbnailToolbarButton)
+                        Dim handlers = GetType(ThumbnailToolbarButton).GetField("Click", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(button)
+                        CType(handlers, EventHandler)(button, EventArgs.Empty)
+                    End Sub
+        Dim fileDialog As Boolean
+        WhenShown(Function(f) f.Text = form.diaOpenFile.Title, Sub(f) fileDialog = True)
+        click(form.w7.buttonOpen)
+        Assert.True(fileDialog)
+        form.OpnFile(Song(30))
+        Assert.True(Pump(Function() form.ctlPlayer.State = VlcState.Playing))
+        click(form.w7.buttonPlay)
+        Assert.True(Pump(Function() form.ctlPlayer.State = VlcState.Paused))
+        click(form.w7.buttonStop)
+        Assert.True(Pump(Function() form.ctlPlayer.State = VlcState.Stopped))
     End Sub
 End Class
