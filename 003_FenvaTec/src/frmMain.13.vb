@@ -94,18 +94,19 @@ Partial Public Class frmMain
 
         SetTheme(False)
         ' The main form stays loaded but hidden and disabled while the other form is shown.
+        ' ShowInTaskbar goes before Minimized: Mono recreates a minimized window for it and, with no window manager, waits forever.
         If My.Application.CommandLineArgs.Contains("/eac") Then
             niControl.Visible = False
-            Me.WindowState = FormWindowState.Minimized
             Me.ShowInTaskbar = False
+            Me.WindowState = FormWindowState.Minimized
             Me.Enabled = False
             Me.Visible = False
             frmEAC.Show()
         ElseIf My.Application.CommandLineArgs.Contains("/mmr") Then
             'Disable normal ui
             niControl.Visible = False
-            Me.WindowState = FormWindowState.Minimized
             Me.ShowInTaskbar = False
+            Me.WindowState = FormWindowState.Minimized
             Me.Enabled = False
             Me.Visible = False
             ' Load the mywnmusicfrontend
@@ -311,6 +312,8 @@ Partial Public Class frmMain
                         TaskbarManager.Instance.SetProgressState(TaskbarProgressBarState.NoProgress, Me.Handle)
                         TaskbarManager.Instance.SetOverlayIcon(Me.Handle, Nothing, Nothing)
                     End If
+                    ' Open Folder: the folder's next file at the end of each.
+                    If PlayFolder AndAlso e.NewState = VideoLan.VlcState.Ended Then PlayNextInFolder()
                 ' Error and Buffering leave the controls as they are.
                 Case VideoLan.VlcState.Error, VideoLan.VlcState.Buffering
                 Case VideoLan.VlcState.Playing
@@ -379,7 +382,7 @@ Partial Public Class frmMain
         My.Settings.Save()
     End Sub
 
-    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click, niExit.Click
         Me.Close()
     End Sub
 
@@ -388,7 +391,7 @@ Partial Public Class frmMain
         frmAbout.ShowDialog()
     End Sub
 
-    Public Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click, niOpen.Click, btnOpenMenu.Click, btnOpenn.Click
+    Public Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click, niOpen.Click, btnOpenMenu.Click, btnOpenn.Click, btnAdvOpenMenu.Click
         Dim AIOResult As Integer = diaOpenFile.ShowDialog
 
         If AIOResult = DialogResult.Cancel Then
@@ -448,7 +451,7 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub tabLWL_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabPodcasts.Enter
+    Private Sub tabLWL_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabPodcasts.Enter, tabHome.Enter, tabPlayer.Enter, tabYouTube.Enter
         Me.Size = New Size(625, 526)
     End Sub
 
@@ -457,8 +460,10 @@ Partial Public Class frmMain
         Try
             Dim updateProcess As New Process()
             ' A relative working directory is resolved against the current directory.
-            updateProcess.StartInfo.WorkingDirectory = "updater\"
-            updateProcess.StartInfo.FileName = "RalveDorr.exe"
+            ' No trailing backslash and a full file path: Mono neither maps a backslash in the working
+            ' directory nor looks there for the file, as Windows' shell does.
+            updateProcess.StartInfo.WorkingDirectory = "updater"
+            updateProcess.StartInfo.FileName = IO.Path.GetFullPath("updater\RalveDor.exe")
             updateProcess.Start()
             ' Close runs only if Start did not throw. On failure the form stays open and shows the
             ' error.
