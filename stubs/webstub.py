@@ -9,10 +9,13 @@ it receives, from the HOSTS table below; https (CONNECT) gets 403, unknown hosts
   update.example: the player's own host, which its connection check asks; answers the latest version.
   download.example: the player's advert (player.mimg, the blank advert.png beside this file; player.mtext,
       the address it links to) and its store page.
+  post.audioscrobbler.com: the Last.fm scrobble service (submissions protocol 1.2.1) for the users in
+      scrobble_users.txt beside this file; /received lists what it accepted. WEBSTUB_CLOCK_SKEW=seconds
+      moves its clock (to see BADTIME).
   webstub.local/requests: the request lines received so far, one a line (for tests).
 Usage: python3 stubs/webstub.py PORT   (port 0 picks a free one; the listening line shows it)
 """
-import hashlib, json, os, signal, sys, threading
+import hashlib, json, os, signal, sys, threading, time
 from http.server import BaseHTTPRequestHandler, ThreadingHTTPServer
 from urllib.parse import parse_qs, urlsplit
 from xml.sax.saxutils import escape
@@ -89,6 +92,44 @@ def download(path, q):
     return 404, "text/plain", "not found"
 
 
+with open(os.path.join(HERE, "scrobble_users.txt"), encoding="utf-8") as f:
+    USERS = dict(line.split() for line in f if line.strip() and not line.startswith("#"))
+SESSIONS, RECEIVED = {}, []  # user -> the one live session (a new handshake ends the last one); accepted lines
+
+
+def audioscrobbler(path, q):
+    """Handshake GET /?hs=true&...; now-playing and submission POSTs (data in the query string) for a live session."""
+    text = lambda body: (200, "text/plain", body)
+    if path == "/" and q.get("hs") == "true":
+        user, t = q.get("u", ""), q.get("t", "")
+        if user not in USERS or q.get("a") != hashlib.md5((USERS[user] + t).encode()).hexdigest():
+            return text("BADAUTH\n")
+        if not t.isdigit() or abs(int(t) - time.time() - int(os.environ.get("WEBSTUB_CLOCK_SKEW", "0"))) > 300:
+            return text("BADTIME\n")
+        with LOCK:
+            SESSIONS[user] = hashlib.md5(os.urandom(16)).hexdigest()
+            return text("OK\n%s\nhttp://post.audioscrobbler.com/np_1.2\nhttp://post.audioscrobbler.com/protocol_1.2\n" % SESSIONS[user])
+    if path == "/received":
+        with LOCK:
+            return text("".join(line + "\n" for line in RECEIVED))
+    if path not in ("/np_1.2", "/protocol_1.2"):
+        return 404, "text/plain", "not found"
+    with LOCK:
+        user = next((u for u, s in SESSIONS.items() if s == q.get("s")), None)
+    if user is None:
+        return text("BADSESSION\n")
+    if path == "/np_1.2":  # one track: a, t, b, l
+        tracks, kind = [[q.get(k, "") for k in "atbl"]], "nowplaying"
+    else:  # up to 50 tracks: a[i], t[i], b[i], l[i], i[i] (the start time)
+        tracks, kind = [[q.get("%s[%d]" % (k, i), "") for k in "atbli"] for i in range(50) if "i[%d]" % i in q], "submission"
+    if not tracks or not all(track[0] and track[1] for track in tracks):
+        return text("FAILED Plugin bug: Not all request variables are set\n")
+    with LOCK:
+        RECEIVED.extend("%s %s: %s - %s [%s] %ss%s" % (kind, user, *track[:4], "".join(" started " + i for i in track[4:]))
+                        for track in tracks)
+    return text("OK\n")
+
+
 def requests(path, q):
     with LOCK:
         return 200, "text/plain", "".join(line + "\n" for line in LOG)
@@ -101,6 +142,7 @@ HOSTS = {
     "download.lyrics-mirror.example": lyricsplugin,
     "update.example": update,
     "download.example": download,
+    "post.audioscrobbler.com": audioscrobbler,
     "webstub.local": requests,
 }
 
@@ -124,6 +166,7 @@ class Proxy(BaseHTTPRequestHandler):
             self.wfile.write(data)
 
     do_HEAD = do_GET
+    do_POST = do_GET  # the scrobble POSTs carry their data in the query string; a body is not read
 
     def do_CONNECT(self):
         with LOCK:

@@ -64,8 +64,8 @@ Public Module LastfmScrobbler
             Return False
         End If
 
-        UserName = userName
-        Password = password
+        LastfmScrobbler.UserName = userName
+        LastfmScrobbler.Password = password
 
         Dim Tiempo As Long = GetUnixTimeSpamp(Now())
         ' The same Tiempo value goes into t and into the hashed token, so both must come from this
@@ -232,6 +232,7 @@ Public Module LastfmScrobbler
                 myHttpWebResponse = myHttpWebRequest.GetResponse
                 Dim MyResponse As New System.IO.StreamReader(myHttpWebResponse.GetResponseStream(), System.Text.Encoding.UTF8)
                 Dim result As String = MyResponse.ReadLine
+                MyResponse.Close()
                 Select Case result
                     Case "OK"
                         HardFailureCounter = 0
@@ -357,6 +358,7 @@ Public Module LastfmScrobbler
                 myHttpWebResponse = myHttpWebRequest.GetResponse
                 Dim MyResponse As New System.IO.StreamReader(myHttpWebResponse.GetResponseStream(), System.Text.Encoding.UTF8)
                 Dim result As String = MyResponse.ReadLine
+                MyResponse.Close()
                 Select Case result
                     Case "OK"
                         ' Only the keys actually sent are removed, and only on OK. Any other reply

@@ -18,5 +18,9 @@ namespace ComponentFactory.Krypton.Toolkit
         public PaletteNode StateNormal { get; } = PaletteNode.Make();
     }
 
-    public class KryptonComboBox : ComboBox { }
+    public class KryptonComboBox : ComboBox, ISupportInitialize
+    {
+        public void BeginInit() { }
+        public void EndInit() { }
+    }
 }

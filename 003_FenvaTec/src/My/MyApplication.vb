@@ -26,7 +26,8 @@ Namespace My
         End Property
 
         Private Sub MyApplication_Shutdown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shutdown
-
+            ' The pending scrobbles wait for the next start (no queue while Last.fm was never loaded).
+            If LastfmScrobbler.ScrobblingCache IsNot Nothing Then LastfmScrobbler.SerializarScrobblingCache()
         End Sub
 
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
