@@ -19,20 +19,6 @@ Public Class MenuTests
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
     End Sub
 
-    ' Runs check on the open window that match finds once it shows (a modal dialog's loop running), then closes it.
-    Private Shared Sub WhenShown(match As Func(Of Form, Boolean), check As Action(Of Form))
-        Dim timer As New Windows.Forms.Timer With {.Interval = 100}
-        AddHandler timer.Tick,
-            Sub()
-                Dim window = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso match(f))
-                If window Is Nothing Then Return
-                timer.Dispose()
-                check(window)
-                window.Close()
-            End Sub
-        timer.Start()
-    End Sub
-
     ' Job 1: the audio control below the main window, the device's volume, Options' stick and on-top.
     <Fact>
     Public Sub AudioControlShowsBelowThePlayerWithTheDeviceVolumeAndSetsIt()

@@ -62,15 +62,25 @@ Public MustInherit Class PlayerTest
         Return True
     End Function
 
+    ' Runs check on the open window that match finds once it shows (a modal dialog's loop running), then
+    ' closes it. The timer is returned so that a caller who no longer waits can dispose of it.
+    Protected Shared Function WhenShown(match As Func(Of Form, Boolean), check As Action(Of Form)) As Windows.Forms.Timer
+        Dim timer As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler timer.Tick,
+            Sub()
+                Dim window = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso match(f))
+                If window Is Nothing Then Return
+                timer.Dispose()
+                check(window)
+                window.Close()
+            End Sub
+        timer.Start()
+        Return timer
+    End Function
+
     ' Shows the player; the offline notice, when it shows, is closed and noted.
     Protected Function Start() As FenvaTec.frmMain
-        Dim closer As New Windows.Forms.Timer With {.Interval = 100}
-        AddHandler closer.Tick,
-            Sub()
-                Dim notice = Application.OpenForms.OfType(Of FenvaTec.frmInternetload)().FirstOrDefault()
-                If notice IsNot Nothing Then OfflineNoticeShown = True : notice.Close()
-            End Sub
-        closer.Start()
+        Dim closer = WhenShown(Function(f) TypeOf f Is FenvaTec.frmInternetload, Sub(f) OfflineNoticeShown = True)
         Main.Show()
         Pump(Function() Main.ctlPlayer IsNot Nothing)
         closer.Dispose()
