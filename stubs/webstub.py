@@ -68,8 +68,8 @@ def leoslyrics(path, q):
 def lyrdb(path, q):
     # Two readers: LyrDBGrabber takes a getlyr reply whole (trimming whitespace), the player's "LYRDB"
     # branch cuts it at its last "<", so no one reply reads right in both. They differ only in the
-    # lookup: the grabber form-encodes artist and title (a space comes as "+"), the branch sends them
-    # as they are (a space comes as "%20"). The branch gets ids ending in "t", whose lyrics end with
+    # lookup: the grabber form-encodes artist and title (a space comes as "+"), the branch escapes them
+    # as URI data (a space comes as "%20"). The branch gets ids ending in "t", whose lyrics end with
     # a "<br />" tag; artist and title without a space look the same from both and get the plain ids.
     if path == "/lookup.php":  # q=artist|title -> lines "id\artist\title"; empty when none
         artist, _, title = q.get("q", "").partition("|")

@@ -50,7 +50,7 @@ Module General
         If s Is Nothing Then
             Return ""
         Else
-            Return Uri.EscapeUriString(s)
+            Return Uri.EscapeDataString(s)
         End If
     End Function
 

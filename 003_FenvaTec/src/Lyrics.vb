@@ -24,7 +24,7 @@ Module Lyrics
             ' and the result is "No Lyrics Found".
             If My.Settings.LyricsService = "LYRDB" And CheckConn.IsConnected = True Then
                 Try
-                    Dim Url As String = String.Format("http://webservices.lyrdb.com/lookup.php?q={0}|{1}&for=match", Artist, Title)
+                    Dim Url As String = String.Format("http://webservices.lyrdb.com/lookup.php?q={0}|{1}&for=match", URLEncode(Artist), URLEncode(Title))
 
                     Dim LyricsWebClient As New System.Net.WebClient
                     Dim DownloadedText As String = LyricsWebClient.DownloadString(Url)

@@ -127,10 +127,11 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Loads the pending scrobbles, then signs in with the stored user and password value.
+    ''' Loads the pending scrobbles unless they are already in memory (a sign-in from Options keeps
+    ''' the queue), then signs in with the stored user and password value.
     ''' </summary>
     Public Sub LastfmHandshake()
-        LastfmScrobbler.DesSerializarScrobblingCache()
+        If LastfmScrobbler.ScrobblingCache Is Nothing Then LastfmScrobbler.DesSerializarScrobblingCache()
         LastfmScrobbler.Handshake(My.Settings.LastFMUsr, My.Settings.LastFMPassword, HardFailure)
     End Sub
 

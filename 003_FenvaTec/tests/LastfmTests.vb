@@ -93,8 +93,8 @@ Public Class LastfmTests
 
     <Fact>
     Public Sub OpeningAFileSendsTheNowPlayingNotice()
-        SignedIn().OpnFile(Song(5))
-        Assert.True(Pump(Function() Received().Contains("nowplaying tester: Mirela Vos - Paper Harbour [Harbour Songs] 5s")))
+        SignedIn().OpnFile(Song(5, "Salt & Cedar", "Café #1 + 2"))
+        Assert.True(Pump(Function() Received().Contains("nowplaying tester: Salt & Cedar - Café #1 + 2 [Harbour Songs] 5s")))
     End Sub
 
     <Fact>
@@ -104,8 +104,8 @@ Public Class LastfmTests
         Assert.True(Pump(Function() form.ctlPlayer.State = VlcState.Playing))
         form.btnStop_Click(Nothing, EventArgs.Empty)
         Assert.True(Pump(Function() Received().Contains("submission tester: Mirela Vos - Salt Wind [Harbour Songs] 30s started")))
-        form.OpnFile(Song(1, title:="Low Tide"))
-        Assert.True(Pump(Function() Received().Contains("submission tester: Mirela Vos - Low Tide [Harbour Songs] 1s started")))
+        form.OpnFile(Song(1, "Salt & Cedar", "Low Tide"))
+        Assert.True(Pump(Function() Received().Contains("submission tester: Salt & Cedar - Low Tide [Harbour Songs] 1s started")))
     End Sub
 
     <Fact>
@@ -126,6 +126,18 @@ Public Class LastfmTests
         Assert.True(Pump(Function() Received().Contains("submission tester: Mirela Vos - Salt Wind")))
         Assert.Contains("t[0]=Low%20Tide&", Stub.Requests().Split({vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains("t[1]=Salt%20Wind&")))
         Assert.Empty(LastfmScrobbler.ScrobblingCache)
+    End Sub
+
+    <Fact>
+    Public Sub SavingTheLoginInOptionsKeepsThePendingScrobbles()
+        Dim form = SignedIn()
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:1")
+        form.OpnFile(Song(1, title:="Low Tide"))
+        Assert.True(Pump(Function() LastfmScrobbler.ScrobblingCache.Count = 1))
+        WebRequest.DefaultWebProxy = New WebProxy(Stub.Url)
+        SaveInOptions(Password)
+        Assert.Contains("with username: tester: OK", Main.rtbLFL.Text)
+        Assert.Equal("Low Tide", LastfmScrobbler.ScrobblingCache.Single().Value.TrackName)
     End Sub
 End Class
 

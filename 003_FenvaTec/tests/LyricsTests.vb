@@ -87,6 +87,16 @@ Public Class LyricsTests
     End Sub
 
     <Fact>
+    Public Sub LyrdbSendsNamesWithAnAmpersandWhole()
+        FenvaTec.My.MySettings.Default.LyricsService = "LYRDB"
+        FenvaTec.My.MySettings.Default.Save()
+        Dim form = Start()
+        form.OpnFile(Song(30, "Salt & Cedar", "Café Midnight"))
+        form.tsLyricsReload.PerformClick()
+        Assert.Equal("She said ""stay"" at the café door" & vbLf & "the clock ran slow, we asked for more", Shown())
+    End Sub
+
+    <Fact>
     Public Sub SaveWritesTheShownLyricsIntoTheFileAndClearEmptiesIt()
         Dim form = Start()
         Dim name = Song(30)
