@@ -314,8 +314,9 @@ Partial Public Class frmMain
                     End If
                     ' Open Folder: the folder's next file at the end of each.
                     If PlayFolder AndAlso e.NewState = VideoLan.VlcState.Ended Then PlayNextInFolder()
-                ' Error and Buffering leave the controls as they are.
+                ' Error and Buffering leave the controls as they are; Open Folder goes on past a file the engine can't play.
                 Case VideoLan.VlcState.Error, VideoLan.VlcState.Buffering
+                    If PlayFolder AndAlso e.NewState = VideoLan.VlcState.Error Then PlayNextInFolder()
                 Case VideoLan.VlcState.Playing
                     sbProcess.Enabled = True
                     btnPlay.Text = "Pause"

@@ -32,6 +32,8 @@ Partial Public Class frmMain
     ''' </summary>
     Public Sub OpnFile(ByVal FilePath As String)
         If Not IO.File.Exists(FilePath) AndAlso Not FilePath.Contains("://") Then Return
+        ' A file opened by hand ends Open Folder's play; PlayNextInFolder sets it again.
+        PlayFolder = False
         Try
             InfoTag = TagLib.File.Create(FilePath)
         Catch ex As Exception

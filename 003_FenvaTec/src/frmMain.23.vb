@@ -31,7 +31,7 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Plays the chosen folder's files in turn, in name order; VlcPlayer_StateChanged starts the next at each end.
+    ''' Plays the chosen folder's files in turn, in name order; VlcPlayer_StateChanged starts the next at each end or error.
     ''' </summary>
     Private Sub btnOpenFolderMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenFolderMenu.Click
         If diaOpenFolder.ShowDialog() = DialogResult.OK Then

@@ -131,6 +131,28 @@ Public Class MenuTests
         Assert.True(fileDialog)
     End Sub
 
+    ' Issue 12: every song of the folder plays past files that aren't songs; a file opened by hand ends the folder's play.
+    <Fact>
+    Public Sub OpenFolderPlaysEverySongPastOtherFilesUntilAFileIsOpenedByHand()
+        Dim form = Start()
+        Dim dir = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+        File.Move(Song(1, title:="One"), Path.Combine(dir, "a.wav"))
+        File.WriteAllText(Path.Combine(dir, "desktop.ini"), "[.ShellClassInfo]")
+        Using picture As New Bitmap(8, 8)
+            picture.Save(Path.Combine(dir, "Folder.jpg"), Imaging.ImageFormat.Jpeg)
+        End Using
+        File.Move(Song(30, title:="Two"), Path.Combine(dir, "m.wav"))
+        File.Move(Song(1, title:="Three"), Path.Combine(dir, "z.wav"))
+        form.diaOpenFolder.SelectedPath = dir
+        WhenShown(Function(f) f.Text = "Browse For Folder", Sub(f) f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick())
+        form.btnOpenFolderMenu.PerformClick()
+        Assert.True(Pump(Function() form.tagPlayer.Text = "Mirela Vos - Two" AndAlso form.ctlPlayer.State = VlcState.Playing))
+        form.OpnFile(Song(1, title:="By Hand"))
+        Assert.True(Pump(Function() form.ctlPlayer.State = VlcState.Ended AndAlso form.btnPlay.Text = "Play"))
+        Assert.Equal("Mirela Vos - By Hand", form.tagPlayer.Text)
+        Directory.Delete(dir, True)
+    End Sub
+
     ' Job 6: About shows the advert; the cover shows large and a click on it gives the window back; the advert,
     ' Buy Now, Feedback, Remote Help, the video icon and the file name hand an address or folder to the shell,
     ' which has no browser or file manager here (Mono throws Win32Exception).

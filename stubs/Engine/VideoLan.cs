@@ -88,18 +88,22 @@ namespace VideoLan
                 Halt();
                 media = null;
                 offset = length = 0;
+                // A new media replaces the old one quietly: no Stopped event (and each unreadable file reports Error).
+                state = VlcState.Stopped;
                 try
                 {
                     using (var file = TagLib.File.Create(path))
+                    {
+                        // A picture or any file with no sound or video in it is no media.
+                        if ((file.Properties.MediaTypes & (TagLib.MediaTypes.Audio | TagLib.MediaTypes.Video)) == 0) throw new NotSupportedException(path);
                         length = (long)file.Properties.Duration.TotalMilliseconds;
+                    }
                     media = path;
-                    // A new media replaces the old one quietly: no Stopped event.
-                    state = VlcState.Stopped;
                 }
                 catch (Exception)
                 {
                     // A stream or disc address (http://..., dvd://) plays with no known length.
-                    if (path.Contains("://")) { media = path; state = VlcState.Stopped; }
+                    if (path.Contains("://")) media = path;
                     else SetState(VlcState.Error);
                 }
             }
