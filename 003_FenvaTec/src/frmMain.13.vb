@@ -513,6 +513,7 @@ Partial Public Class frmMain
 
     Private Sub trackVolume_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles trackVolume.Scroll
         ctlPlayer.Audio.Volume = trackVolume.Value
+        MuteCheck = 0
         ' 50 and above shows full, 0 to 1 shows none, and 2 to 49 shows low.
         If trackVolume.Value >= 50 Then
             btnMute2.Image = My.Resources.resSound_full

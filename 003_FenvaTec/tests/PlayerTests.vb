@@ -109,6 +109,17 @@ Public Class PlaybackTests
         Assert.Equal(30, form.ctlPlayer.Audio.Volume)
     End Sub
 
+    ' Issue 12: after the volume slider has moved (sound back), Mute mutes again.
+    <Fact>
+    Public Sub AfterTheSliderMovedMuteMutes()
+        Dim form = Start()
+        form.btnMute2.PerformClick()
+        GetType(MB.Controls.ColorSlider).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.trackVolume, {New KeyEventArgs(Keys.Up)})
+        Assert.Equal(form.trackVolume.Value, form.ctlPlayer.Audio.Volume)
+        form.btnMute2.PerformClick()
+        Assert.Equal(0, form.ctlPlayer.Audio.Volume)
+    End Sub
+
     <Fact>
     Public Sub AStartSwitchOrAMissingFileOpensNothing()
         Dim form = Start()
