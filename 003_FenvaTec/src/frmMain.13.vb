@@ -452,7 +452,8 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub tabLWL_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabPodcasts.Enter, tabHome.Enter, tabPlayer.Enter, tabYouTube.Enter
+    Private Sub tabLWL_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabPodcasts.Enter, tabHome.Enter, tabPlayer.Enter, tabYouTube.Enter, tabLyrics.Enter
+        If sender Is tabYouTube Then SizeBeforeYouTube = Me.Size
         Me.Size = New Size(625, 526)
     End Sub
 

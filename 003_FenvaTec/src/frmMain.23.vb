@@ -6,6 +6,11 @@ Partial Public Class frmMain
     ''' </summary>
     Private FolderFiles As New Queue(Of String)
 
+    ''' <summary>
+    ''' The window's size before the YouTube tab was entered, given back when it is left.
+    ''' </summary>
+    Private SizeBeforeYouTube As Size
+
     Private Sub btnEAC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEAC.Click, niEAC.Click
         frmEAC.Show()
     End Sub
@@ -115,9 +120,9 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Gives back the compact size that entering the tab took (see tabLWL_Enter).
+    ''' Gives back the size the window had before entering the tab (see tabLWL_Enter).
     ''' </summary>
     Private Sub tabYouTube_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabYouTube.Leave
-        Me.Size = New Size(625, 178)
+        Me.Size = SizeBeforeYouTube
     End Sub
 End Class

@@ -197,6 +197,19 @@ Public Class MenuTests
         Assert.True(form.IsDisposed)
     End Sub
 
+    ' Issue 12: leaving YouTube gives back the size from before entering it; the Lyrics tab sizes the window as the others do.
+    <Fact>
+    Public Sub LeavingYouTubeGivesBackItsSizeAndLyricsSizesTheWindow()
+        Dim form = Start()
+        Raise(form.tabPodcasts, "OnEnter")
+        Raise(form.tabYouTube, "OnEnter")
+        Raise(form.tabYouTube, "OnLeave")
+        Assert.Equal(New Size(625, 526), form.Size)
+        form.Size = New Size(625, 178)
+        Raise(form.tabLyrics, "OnEnter")
+        Assert.Equal(New Size(625, 526), form.Size)
+    End Sub
+
     ' Job 8: Control TaskBar (hidden by the designer) shows frmWinTaskDemo, whose tasks call user32 (Mono has
     ' no FindWindow); MyWn Radio shows frmMywnMusicStreamer, which plays the typed address.
     <Fact>
