@@ -438,7 +438,7 @@ Partial Public Class frmMain
     Private Sub btnFullscreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFullscreen.Click, btnFullscreenN.Click, btnTSFullscreen.Click, niFulls.Click
         If ctlPlayer.State = VideoLan.VlcState.Playing Then
             Try
-                frmFscreen.Show()
+                If My.Settings.FullscreenClose Then frmFscreen.Show()
                 ctlPlayer.Video.ToggleFullScreen()
             Catch ex As Exception
             End Try

@@ -59,8 +59,8 @@ Partial Public Class frmMain
         tagPlayer.Text = If(String.IsNullOrEmpty(Song.Artist), Song.TrackName, Song.Artist & " - " & Song.TrackName)
         tagFilename.Text = IO.Path.GetFileName(FilePath)
         tagTime.Text = TimeString(0) & " / " & TimeString(Song.LengthInSeconds)
-        tagFilename.Visible = True
-        tagTime.Visible = True
+        tagFilename.Visible = My.Settings.MediaInfo
+        tagTime.Visible = My.Settings.MediaInfo
         tagArt.Image = If(cover, noCoverArt)
         niCoverart.Image = tagArt.Image
         ctlPlayer.Load(FilePath)

@@ -99,7 +99,7 @@ Public Class OptionsSaveTests
             Sub(o)
                 o.cbSMR.Checked = False
                 Assert.False(form.niControl.Visible)
-                o.cbMediaInfo.Checked = True
+                o.cbMediaInfo.Checked = False
                 o.cbEAConTop.Checked = True
                 o.cbSticktoPlayer.Checked = False
                 o.cbVideoChoice.Checked = True
@@ -112,7 +112,7 @@ Public Class OptionsSaveTests
                 o.cbSendErrorReport.Checked = False
                 Assert.Contains("During the Beta period", Said.Single())
                 Assert.False(o.cbSendErrorReport.Checked)
-                o.cbFullscreenClose.Checked = True
+                o.cbFullscreenClose.Checked = False
                 o.cbAutoUpdate.Checked = False
                 Assert.Equal("Disabled", o.txtStatus.Text)
                 o.cbWindows7.Checked = False
@@ -125,7 +125,7 @@ Public Class OptionsSaveTests
             End Sub)
         Dim saved = FenvaTec.My.MySettings.Default
         saved.Reload()
-        Assert.Equal({False, True, True, False, True, False, False, True, False, False, True, False, False, False},
+        Assert.Equal({False, False, True, False, True, False, False, True, False, False, False, False, False, False},
                      {saved.MediaRemote, saved.MediaInfo, saved.EacOnTop, saved.EACStick, saved.VideoChoice, saved.Lyrics, saved.TabHome,
                       saved.TabPodcasts, saved.TabYouTube, saved.ErrorReporting, saved.FullscreenClose, saved.AutoUpdate, saved.Windows7, saved.AdvertDisable})
         Assert.Equal("MTV Video", saved.VideoPro)
@@ -133,7 +133,7 @@ Public Class OptionsSaveTests
         FenvaTec.My.MyProject.Forms.frmOptions = Nothing
         InOptions(form.btnOptions,
             Sub(o)
-                Assert.Equal({False, True, True, False, True, False, False, True, False, False, True, False, False},
+                Assert.Equal({False, False, True, False, True, False, False, True, False, False, False, False, False},
                              {o.cbSMR.Checked, o.cbMediaInfo.Checked, o.cbEAConTop.Checked, o.cbSticktoPlayer.Checked, o.cbVideoChoice.Checked,
                               o.cbLyrics.Checked, o.cbHome.Checked, o.cbPodcasts.Checked, o.cbYouTube.Checked, o.cbSendErrorReport.Checked,
                               o.cbFullscreenClose.Checked, o.cbAutoUpdate.Checked, o.cbWindows7.Checked})
@@ -183,6 +183,24 @@ Public Class OptionsTests
         Dim before = Tabs()
         InOptions(form.btnOptions, Sub(o) Assert.Equal(before, Tabs()))
         Assert.Equal({"tabPlayer", "tabHome", "tabPodcasts", "tabYouTube", "tabLyrics"}, before)
+    End Sub
+
+    ' Issue 12: Show Media Info and Enable Close Button, on at first, turned off leave the status bar's media info and the full
+    ' screen Close overlay hidden.
+    <Fact>
+    Public Sub MediaInfoAndFullscreenCloseOffHideTheFileInfoAndTheCloseOverlay()
+        Dim form = Start()
+        InOptions(form.btnOptions,
+            Sub(o)
+                Assert.True(o.cbMediaInfo.Checked AndAlso o.cbFullscreenClose.Checked)
+                o.cbMediaInfo.Checked = False
+                o.cbFullscreenClose.Checked = False
+            End Sub)
+        form.OpnFile(Song(30))
+        Assert.True(Pump(Function() form.ctlPlayer.State = VideoLan.VlcState.Playing))
+        Assert.False(form.tagFilename.Visible OrElse form.tagTime.Visible)
+        form.btnFullscreen.PerformClick()
+        Assert.False(FenvaTec.My.MyProject.Forms.frmFscreen.Visible)
     End Sub
 
     ' A saved provider not in the list is reported and leaves the provider unselected and the icon as it was.
