@@ -314,8 +314,9 @@ Partial Public Class frmMain
                     End If
                     ' Open Folder: the folder's next file at the end of each.
                     If PlayFolder AndAlso e.NewState = VideoLan.VlcState.Ended Then PlayNextInFolder()
-                ' Error and Buffering leave the controls as they are.
+                ' Error and Buffering leave the controls as they are; Open Folder goes on past a file the engine can't play.
                 Case VideoLan.VlcState.Error, VideoLan.VlcState.Buffering
+                    If PlayFolder AndAlso e.NewState = VideoLan.VlcState.Error Then PlayNextInFolder()
                 Case VideoLan.VlcState.Playing
                     sbProcess.Enabled = True
                     btnPlay.Text = "Pause"
@@ -437,7 +438,7 @@ Partial Public Class frmMain
     Private Sub btnFullscreen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFullscreen.Click, btnFullscreenN.Click, btnTSFullscreen.Click, niFulls.Click
         If ctlPlayer.State = VideoLan.VlcState.Playing Then
             Try
-                frmFscreen.Show()
+                If My.Settings.FullscreenClose Then frmFscreen.Show()
                 ctlPlayer.Video.ToggleFullScreen()
             Catch ex As Exception
             End Try
@@ -451,7 +452,8 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub tabLWL_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabPodcasts.Enter, tabHome.Enter, tabPlayer.Enter, tabYouTube.Enter
+    Private Sub tabLWL_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabPodcasts.Enter, tabHome.Enter, tabPlayer.Enter, tabYouTube.Enter, tabLyrics.Enter
+        If sender Is tabYouTube Then SizeBeforeYouTube = Me.Size
         Me.Size = New Size(625, 526)
     End Sub
 
@@ -512,6 +514,7 @@ Partial Public Class frmMain
 
     Private Sub trackVolume_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles trackVolume.Scroll
         ctlPlayer.Audio.Volume = trackVolume.Value
+        MuteCheck = 0
         ' 50 and above shows full, 0 to 1 shows none, and 2 to 49 shows low.
         If trackVolume.Value >= 50 Then
             btnMute2.Image = My.Resources.resSound_full

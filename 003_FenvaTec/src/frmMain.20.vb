@@ -32,6 +32,8 @@ Partial Public Class frmMain
     ''' </summary>
     Public Sub OpnFile(ByVal FilePath As String)
         If Not IO.File.Exists(FilePath) AndAlso Not FilePath.Contains("://") Then Return
+        ' A file opened by hand ends Open Folder's play; PlayNextInFolder sets it again.
+        PlayFolder = False
         Try
             InfoTag = TagLib.File.Create(FilePath)
         Catch ex As Exception
@@ -57,8 +59,8 @@ Partial Public Class frmMain
         tagPlayer.Text = If(String.IsNullOrEmpty(Song.Artist), Song.TrackName, Song.Artist & " - " & Song.TrackName)
         tagFilename.Text = IO.Path.GetFileName(FilePath)
         tagTime.Text = TimeString(0) & " / " & TimeString(Song.LengthInSeconds)
-        tagFilename.Visible = True
-        tagTime.Visible = True
+        tagFilename.Visible = My.Settings.MediaInfo
+        tagTime.Visible = My.Settings.MediaInfo
         tagArt.Image = If(cover, noCoverArt)
         niCoverart.Image = tagArt.Image
         ctlPlayer.Load(FilePath)
