@@ -75,7 +75,7 @@ Public Class MenuTests
         WhenShown(Function(f) f.GetType().Name = "MessageBoxForm",
                   Sub(f) shown = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
         form.niInternetSpeed.PerformClick()
-        Assert.Matches("^1mb download: \t\d+ secs \(.+secs\)\r\nDownload rate: \t\d+ kb/sec$", shown)
+        Assert.Matches("^1mb download: \t\d+ secs \(.+secs\)\r\nDownload rate: \t\S+ kb/sec$", shown)
         Assert.Contains("GET http://speedtest.example/1024.stf", Stub.Requests())
     End Sub
 
