@@ -24,6 +24,8 @@ Public Class frmMain
     Private _OpenApplication As String
     Private _FilesToDownload As Integer
     Private _FilesDownloaded As Integer
+    Private _Updating As Boolean
+    Private _CloseWhenDone As Boolean
 
     Private Function CheckNull(ByVal Value As Object) As String
         If IsDBNull(Value) Then
@@ -188,10 +190,14 @@ Public Class frmMain
 
     Private Sub updater_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         _HTTPDownloader.Cancel()
+        'Closed inside the downloader's DoEvents, the window would go but its quit message with it: Timer_Tick closes when the download stops
+        e.Cancel = _Updating
+        _CloseWhenDone = _Updating
     End Sub
 
     Private Sub Timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer.Tick
         Try
+            _Updating = True
             Application.DoEvents()
 
             Timer.Enabled = False
@@ -232,6 +238,8 @@ Public Class frmMain
         Catch ex As Exception
             message.Text = Err.Description
         End Try
+        _Updating = False
+        If _CloseWhenDone Then Close()
     End Sub
 
     Private Sub _HTTPDownloader_DownloadFailed(ByVal DownloadURLItem As pelvifen.http_downloaderItem, ByVal DownloadError As String) Handles _HTTPDownloader.DownloadFailed

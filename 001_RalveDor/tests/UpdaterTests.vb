@@ -73,7 +73,7 @@ Public Class UpdaterTests
 
     Private ReadOnly Dir As String = Application.StartupPath
     Private ReadOnly Server As New FileServer
-    Private ReadOnly Made As New List(Of String) From {"settings.xml", "updates.xml", "ran.flag"}
+    Private ReadOnly Made As New List(Of String) From {"settings.xml", "updates.xml", "ran.flag", "_big.bin"}
 
     Private Sub Settings(version As Integer, Optional run As String = "")
         File.WriteAllText(Path.Combine(Dir, "settings.xml"),
@@ -102,6 +102,17 @@ Public Class UpdaterTests
         End While
         Return form
     End Function
+
+    ' The download runs inside the updater's timer tick, so the close is posted from another thread
+    ' once the server is sending the slow file.
+    Private Sub CloseWhenSending(form As Form)
+        Dim closer As New Thread(
+            Sub()
+                Server.Sending.WaitOne()
+                form.BeginInvoke(New Action(AddressOf form.Close))
+            End Sub)
+        closer.Start()
+    End Sub
 
     Private Shared Function Finished(form As RalveDor.frmMain) As Boolean
         Return form.IsDisposed OrElse form.message.Text.StartsWith("All") OrElse form.message.Text.StartsWith("No ")
@@ -198,20 +209,37 @@ Public Class UpdaterTests
         Settings(1)
         Updates("big.bin", "2", "after.txt", "2")
         Server.Slow = "big.bin"
-        ' The download runs inside the updater's timer tick, so the close is posted from another
-        ' thread once the server is sending the file.
-        Dim form = RalveDor.My.MyProject.Forms.frmMain
-        Dim closer As New Thread(
-            Sub()
-                Server.Sending.WaitOne()
-                form.BeginInvoke(New Action(AddressOf form.Close))
-            End Sub)
-        closer.Start()
+        CloseWhenSending(RalveDor.My.MyProject.Forms.frmMain)
         Run(Function(f) f.IsDisposed)
         Thread.Sleep(500)
         Assert.DoesNotContain("after.txt", Server.Requests)
         Assert.False(Landed("after.txt"))
         Assert.Equal("1", Version())
+    End Sub
+
+    ' Issue 11: a cancelled download leaves the installed file as it was.
+    <Fact>
+    Public Sub ClosingDuringADownloadKeepsTheInstalledFile()
+        File.WriteAllText(Path.Combine(Dir, "big.bin"), "the installed big.bin")
+        Settings(1)
+        Updates("big.bin", "2")
+        Server.Slow = "big.bin"
+        CloseWhenSending(RalveDor.My.MyProject.Forms.frmMain)
+        Run(Function(f) f.IsDisposed)
+        Assert.Equal("the installed big.bin", File.ReadAllText(Path.Combine(Dir, "big.bin")))
+    End Sub
+
+    ' Issue 11: closed during a download, the updater started as the program starts (its MyApplication) ends.
+    <Fact>
+    Public Sub ClosingDuringADownloadEndsTheUpdater()
+        Settings(1)
+        Updates("big.bin", "2")
+        Server.Slow = "big.bin"
+        Dim updater As New Thread(Sub() RalveDor.My.MyApplication.Main({})) With {.IsBackground = True}
+        updater.Start()
+        Assert.True(Server.Sending.WaitOne(30000))
+        CloseWhenSending(Application.OpenForms.OfType(Of RalveDor.frmMain)().Single())
+        Assert.True(updater.Join(30000))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -99,7 +99,7 @@ Public Class http_downloader
                 FileDownloadFailed = True
                 RetValue = True
             End Try
-            If FileDownloadFailed = False Then
+            If FileDownloadFailed = False And _Cancel = False Then
                 Application.DoEvents()
                 File.Delete(CreateDirectoryIfNotExist(DownloadUrlItem.Folder) & DownloadUrlItem.Filename)
                 File.Move(CreateDirectoryIfNotExist(DownloadUrlItem.Folder) & "_" & DownloadUrlItem.Filename, CreateDirectoryIfNotExist(DownloadUrlItem.Folder) & DownloadUrlItem.Filename)
