@@ -8,7 +8,8 @@ it receives, from the HOSTS table below; https (CONNECT) gets 403, unknown hosts
       the lyric sites of 002_Cyravo's grabbers, answered from lyrics.json beside this file (a song with
       "sites" is only on those). webservices.lyrdb.com also answers the player's own "LYRDB" branch.
   www.wowlyrics.example: WowLyricsGrabber's site, the lyrics as plain text ("" when none), from lyrics.json.
-  update.example: the player's own host, which its connection check asks; answers the latest version.
+  update.example: the player's own host, which its connection check asks; answers the latest version, and
+      for the updater (player/update/) an updates.xml listing changes.txt at version 2, and that file.
   download.example: the player's advert (player.mimg, the blank advert.png beside this file; player.mtext,
       the address it links to) and its store page.
   speedtest.example/1024.stf: 1024 KB of zero bytes, which the player's Internet Speed check times.
@@ -99,8 +100,16 @@ def wowlyrics(path, q):
     return 200, "text/plain", "" if i is None else crlf(SONGS[i]["lyrics"])
 
 
+UPDATES = {  # the latest version, and the updater's list and the one file it lists (settings.xml's url is /player/update/)
+    "/player/update/version/": "1.0.0.0",
+    "/player/update/updates.xml": '<?xml version="1.0" encoding="utf-8"?><updates><settings><message>Version 2 of the player'
+                                  '</message></settings><files><filename>changes.txt</filename><version>2</version></files></updates>',
+    "/player/update/changes.txt": "Version 2 of the player: fixes in the updater.\n",
+}
+
+
 def update(path, q):
-    return (200, "text/plain", "1.0.0.0") if path == "/player/update/version/" else (404, "text/plain", "not found")
+    return (200, "text/plain", UPDATES[path]) if path in UPDATES else (404, "text/plain", "not found")
 
 
 def download(path, q):

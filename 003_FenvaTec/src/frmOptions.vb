@@ -526,6 +526,7 @@ Public Class frmOptions
     End Sub
     Private Sub btnOpenRalveDor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpenRalveDor.Click
         frmRalveDor.ShowDialog()
+        frmRalveDor.Dispose() 'The next run is a new window, which checks the server again
     End Sub
 #End Region
 #Region "Options - Last.fm"

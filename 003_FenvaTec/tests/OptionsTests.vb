@@ -197,6 +197,42 @@ Public Class OptionsTests
     End Sub
 End Class
 
+' Issue 11: Run RalveDor Lite, with the settings.xml the build ships beside the program (put where the updater
+' looks, the test host's folder), checks the stand-in's update host again on each run.
+Public Class RalveDorLiteTests
+    Inherits OptionsTest
+    Implements IClassFixture(Of WebStub)
+    Private ReadOnly Made As String() = {"settings.xml", "updates.xml", "changes.txt"}.Select(Function(n) Path.Combine(Application.StartupPath, n)).ToArray()
+
+    Public Sub New(stub As WebStub)
+        MyBase.New(stub.Url)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "settings.xml"), Made(0), True)
+    End Sub
+
+    <Fact>
+    Public Sub EachRunChecksAgain()
+        Dim form = Start()
+        Dim results As New List(Of String)
+        InOptions(form.btnOptions,
+            Sub(o)
+                For run = 1 To 2
+                    WhenShown(Function(f) TypeOf f Is FenvaTec.frmRalveDor AndAlso f.Controls("message").Text Like "[AN]* update*",
+                              Sub(f) results.Add(f.Controls("message").Text))
+                    o.btnOpenRalveDor.PerformClick()
+                Next
+            End Sub)
+        Assert.Equal({"All updates were successfull", "No updates are available at this time"}, results)
+        Assert.Equal("Version 2 of the player: fixes in the updater." & vbLf, File.ReadAllText(Made(2)))
+    End Sub
+
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
+        For Each name In Made
+            File.Delete(name)
+        Next
+    End Sub
+End Class
+
 ' Job 3 and the scan without an addons folder: the add-ons are looked up beside the program
 ' (here the test host's base folder, which is also its working folder).
 Public Class AddonTests
