@@ -54,6 +54,15 @@ Public MustInherit Class ScrobbleTest
         Return form
     End Function
 
+    ' Signed in, then the service goes down: the finished track "Low Tide" waits in the queue.
+    Protected Function QueuedWhileDown() As FenvaTec.frmMain
+        Dim form = SignedIn()
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:1")
+        form.OpnFile(Song(1, title:="Low Tide"))
+        Assert.True(Pump(Function() LastfmScrobbler.ScrobblingCache.Count = 1))
+        Return form
+    End Function
+
     ' Options > Last.fm: tick, user, password, Save.
     Protected Function SaveInOptions(typed As String) As FenvaTec.frmOptions
         Start()
@@ -110,10 +119,7 @@ Public Class LastfmTests
 
     <Fact>
     Public Sub WithTheServiceDownTheTrackWaitsIsSavedAtExitAndGoesWithTheNextSubmission()
-        Dim form = SignedIn()
-        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:1")
-        form.OpnFile(Song(1, title:="Low Tide"))
-        Assert.True(Pump(Function() LastfmScrobbler.ScrobblingCache.Count = 1))
+        Dim form = QueuedWhileDown()
         Directory.CreateDirectory(Path.GetDirectoryName(QueueFile)) ' as the program's Startup does
         GetType(Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnShutdown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(FenvaTec.My.MyProject.Application, Nothing)
         Assert.True(File.Exists(QueueFile))
@@ -130,10 +136,7 @@ Public Class LastfmTests
 
     <Fact>
     Public Sub SavingTheLoginInOptionsKeepsThePendingScrobbles()
-        Dim form = SignedIn()
-        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:1")
-        form.OpnFile(Song(1, title:="Low Tide"))
-        Assert.True(Pump(Function() LastfmScrobbler.ScrobblingCache.Count = 1))
+        QueuedWhileDown()
         WebRequest.DefaultWebProxy = New WebProxy(Stub.Url)
         SaveInOptions(Password)
         Assert.Contains("with username: tester: OK", Main.rtbLFL.Text)
