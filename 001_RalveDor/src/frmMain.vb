@@ -166,6 +166,7 @@ Public Class frmMain
             Return intID
         Catch ex As Exception
             Console.WriteLine(ex.ToString)
+            message.Text = ex.Message
 
             Return -1
         End Try
@@ -210,10 +211,12 @@ Public Class frmMain
             If _HTTPDownloader.Download = True Then
                 _HTTPDownloader.DownloadURLitems.Clear()
 
-                If LoadUpdates() = 0 Then
+                Dim intUpdates As Integer = LoadUpdates()
+
+                If intUpdates = 0 Then
                     'No updates are available
                     message.Text = "No updates are available at this time"
-                Else
+                ElseIf intUpdates > 0 Then
                     'Close all applications that need to be closed
                     CloseUpdatingApplications()
 
@@ -266,8 +269,6 @@ Public Class frmMain
         Next
 
         Me.Invalidate()
-
-        _FilesDownloaded = _FilesDownloaded + 1
     End Sub
 
     Private Sub _HTTPDownloader_EndFileDownload(ByVal DownloadURLItem As pelvifen.http_downloaderItem) Handles _HTTPDownloader.EndFileDownload
@@ -296,7 +297,7 @@ Public Class frmMain
         Dim myProcess As Process
 
         If Len(_KillProcess.Trim) Then
-            For Each myProcess In Process.GetProcessesByName("")
+            For Each myProcess In Process.GetProcessesByName(_KillProcess.Trim)
                 myProcess.Kill()
             Next
         End If
