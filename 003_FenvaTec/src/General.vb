@@ -97,10 +97,11 @@ Module General
     Public Function GetAdvert(filePath As String) As Image
         If CheckConn.IsConnected Then
             Try
-                Dim wc As New System.Net.WebClient
-                Dim bytes() As Byte = wc.DownloadData(filePath)
-                Dim ms As New System.IO.MemoryStream(bytes)
-                Return Image.FromStream(ms)
+                Using wc As New System.Net.WebClient
+                    Dim bytes() As Byte = wc.DownloadData(filePath)
+                    Dim ms As New System.IO.MemoryStream(bytes)
+                    Return Image.FromStream(ms)
+                End Using
             Catch ex As Exception
                 Return Nothing
             End Try
