@@ -12,10 +12,11 @@ Friend Module InternetSpeed
         Dim result As Object
         Dim rate, seconds, roundedSeconds, startTime As Double
         Dim address As New Uri("http://speedtest.example/1024.stf")
-        Dim client As New WebClient()
-        startTime = Environment.TickCount
-        client.DownloadData(address)
-        endTime = Environment.TickCount
+        Using client As New WebClient()
+            startTime = Environment.TickCount
+            client.DownloadData(address)
+            endTime = Environment.TickCount
+        End Using
         seconds = Math.Floor(endTime - startTime) / 1000
         roundedSeconds = Math.Round(seconds, 0)
         rate = Math.Round(1024 / seconds)
