@@ -86,6 +86,7 @@ Public Class frmAudioControl
     End Sub
 
     Private Sub frmEAC_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        RemoveHandler device.AudioEndpointVolume.OnVolumeNotification, AddressOf AudioEndpointVolume_OnVolumeNotification
         ' When started with /eac, closing this window also ends the main form.
         If My.Application.CommandLineArgs.Contains("/eac") Then
             frmMain.Close()
