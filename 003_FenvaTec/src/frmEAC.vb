@@ -96,6 +96,7 @@ Public Class frmEAC
     End Sub
 
     Private Sub frmEAC_FormClosed(sender As System.Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        RemoveHandler device.AudioEndpointVolume.OnVolumeNotification, AddressOf Me.AudioEndpointVolume_OnVolumeNotification
         If My.Application.CommandLineArgs.Contains("/eac") Then 'If we were started by the /eac switch, exit when the form closes...
             Application.Exit() ' not frmMain.Close(): Mono ignores Close on the disabled main form
         End If
