@@ -37,9 +37,9 @@ Partial Public Class frmMain
         ' writes its settings back there.
         Dim vlcSettings() As String = New String() {"--audio-visual=none", "--no-one-instance", "--no-loop", "--no-drop-late-frames", "--disable-screensaver", _
                                                    "--no-spu", "--no-osd", "--no-sub-autodetect-file", "--config=" & ocdsConfig, "--save-config"}
-        ' The engine is given the current working directory as its path, so starting the program
-        ' from another directory changes where it looks.
-        Vlc = New VideoLan.VideoLanClient(System.Environment.CurrentDirectory, vlcSettings)
+        ' The engine is given the program's own folder as its path, so starting the program
+        ' from another directory does not change where it looks.
+        Vlc = New VideoLan.VideoLanClient(My.Application.Info.DirectoryPath, vlcSettings)
         ctlPlayer = Vlc.NewMediaPlayer(pbPlayer.Handle)
         ' The engine raises these events off the UI thread. The handlers use BeginInvoke to move
         ' back onto it before touching controls.
@@ -54,8 +54,8 @@ Partial Public Class frmMain
         ElseIf NetworkCheck = False Then
             frmInternetload.ShowDialog()
         End If
-        ' Reload reads the values back from the stored settings, so any change made above that was
-        ' not saved is replaced by the stored value.
+        ' Saved first, so the settings upgrade above is kept when Reload reads the stored values back.
+        My.Settings.Save()
         My.Settings.Reload()
         'Autoupdate
         'Checks to see if the interval has elapsed since the last update check
@@ -372,9 +372,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub wbAutoUpdate_Navigated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserNavigatedEventArgs) Handles wbAutoUpdate.Navigated
-        ' Compares the two strings character by character, not as version numbers. For example
-        ' "1.10" sorts before "1.9".
-        If aUpdate < wbAutoUpdate.DocumentText Then
+        ' Compares the dot-separated parts as numbers, so "1.10" is newer than "1.9".
+        If IsNewerVersion(aUpdate, wbAutoUpdate.DocumentText) Then
             frmRalveDor.ShowDialog()
         End If
         ' Stamped after every completed navigation, whether or not a newer version was found, so
@@ -382,6 +381,19 @@ Partial Public Class frmMain
         My.Settings.LastUpdate = SystemTD
         My.Settings.Save()
     End Sub
+
+    Private Function IsNewerVersion(ByVal installed As String, ByVal offered As String) As Boolean
+        Dim a() As String = installed.Trim().Split("."c)
+        Dim b() As String = offered.Trim().Split("."c)
+        For i As Integer = 0 To Max(a.Length, b.Length) - 1
+            Dim x As Integer = 0
+            Dim y As Integer = 0
+            If i < a.Length AndAlso Not Integer.TryParse(a(i), x) Then Return installed < offered
+            If i < b.Length AndAlso Not Integer.TryParse(b(i), y) Then Return installed < offered
+            If x <> y Then Return x < y
+        Next
+        Return False
+    End Function
 
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click, niExit.Click
         Me.Close()
@@ -407,23 +419,23 @@ Partial Public Class frmMain
     ''' </summary>
     Public Sub btnPlay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlay.Click, btnPlayn.Click, btnTSplay.Click, niPlay.Click
         If ctlPlayer.State = VideoLan.VlcState.Playing Then
-            btnPlay.Text = "Pause"
-            btnTSplay.Text = "Pause"
-            niPlay.Text = "Pause"
-            btnPlayn.Image = My.Resources.resPauseX
-            btnPlayn.Image = My.Resources.resPauseX
-            btnPlay.Image = My.Resources.resControl_pause
-            btnTSplay.Image = My.Resources.resControl_pause
-            niPlay.Image = My.Resources.resControl_pause
-            ctlPlayer.Pause()
-        ElseIf ctlPlayer.State = VideoLan.VlcState.Paused Then
             btnPlay.Text = "Play"
             btnTSplay.Text = "Play"
             niPlay.Text = "Play"
             btnPlayn.Image = My.Resources.resStartX
+            btnPlayn.Image = My.Resources.resStartX
             btnPlay.Image = My.Resources.resControl_play
             btnTSplay.Image = My.Resources.resControl_play
             niPlay.Image = My.Resources.resControl_play
+            ctlPlayer.Pause()
+        ElseIf ctlPlayer.State = VideoLan.VlcState.Paused Then
+            btnPlay.Text = "Pause"
+            btnTSplay.Text = "Pause"
+            niPlay.Text = "Pause"
+            btnPlayn.Image = My.Resources.resPauseX
+            btnPlay.Image = My.Resources.resControl_pause
+            btnTSplay.Image = My.Resources.resControl_pause
+            niPlay.Image = My.Resources.resControl_pause
             ctlPlayer.Play()
         End If
     End Sub
