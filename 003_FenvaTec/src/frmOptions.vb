@@ -61,7 +61,7 @@ Public Class frmOptions
 #End Region
         If My.Settings.EACStick = True Then
             cbSticktoPlayer.Checked = True
-        ElseIf My.Settings.MediaRemote = False Then
+        ElseIf My.Settings.EACStick = False Then
             cbSticktoPlayer.Checked = False
         End If
         If My.Settings.EacOnTop = True Then
@@ -377,9 +377,8 @@ Public Class frmOptions
             ' Catch message.
             Dim aFolder As String = diNameArray(lbAddons.SelectedIndex)
             Dim aFile As String
-            ' This path is relative, so it resolves against the process's current directory, not
-            ' the BaseDirectory that AddonLookup scans.
-            aFile = My.Computer.FileSystem.ReadAllText("addons\" & aFolder & "\addon.file")
+            ' This path is built on the same BaseDirectory that AddonLookup scans.
+            aFile = My.Computer.FileSystem.ReadAllText(AppDomain.CurrentDomain.BaseDirectory & "\addons\" & aFolder & "\addon.file")
             MessageBox.Show(aFolder & " | " & aFile & vbNewLine & "Add-on Verification: OK", "Add-on Test System", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             MessageBox.Show("Please install an add-on before pressing this button", "Add-on Test System", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -400,7 +399,7 @@ Public Class frmOptions
             ReDim diNameArray(di.GetDirectories().Length)
             For Each dra In di.GetDirectories()
                 addonInfo = My.Computer.FileSystem.ReadAllText(AppDomain.CurrentDomain.BaseDirectory & "\addons\" & dra.Name & "\addon.name")
-                lbAddons.Items.Add(addonInfo)
+                lbAddons.Invoke(New Action(Sub() lbAddons.Items.Add(addonInfo)))
                 ' Each folder name goes in at the same index as the list item added just before
                 ' it, so diNameArray(lbAddons.SelectedIndex) is the folder behind the selected
                 ' entry.
@@ -450,10 +449,10 @@ Public Class frmOptions
         Try
             Dim aFolder As String = diNameArray(lbAddons.SelectedIndex)
             Dim aFile As String
-            aFile = My.Computer.FileSystem.ReadAllText("addons\" & aFolder & "\addon.file")
+            aFile = My.Computer.FileSystem.ReadAllText(AppDomain.CurrentDomain.BaseDirectory & "\addons\" & aFolder & "\addon.file")
             ' The text of addon.file is joined onto the folder path and started through the shell
             ' as it stands.
-            Process.Start("addons\" & aFolder & "\" & aFile)
+            Process.Start(AppDomain.CurrentDomain.BaseDirectory & "\addons\" & aFolder & "\" & aFile)
         Catch ex As Exception
             MessageBox.Show("Please install an add-on before pressing this button")
         End Try
