@@ -19,7 +19,7 @@ Public Class frmSplashScreen
     End Sub
 
     Private Sub frmSplashScreen_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        If My.Computer.Info.OSVersion < "6" Then
+        If Environment.OSVersion.Version.Major < 6 Then
             Me.FormBorderStyle = FormBorderStyle.FixedDialog
             Me.BackColor = SystemColors.Control
             Exit Sub
@@ -32,7 +32,7 @@ Public Class frmSplashScreen
         m.cxRightWidth = -1
         m.cyTopHeight = -1
         m.cyButtomheight = -1
-        If My.Computer.Info.OSVersion >= "6" Then
+        If Environment.OSVersion.Version.Major >= 6 Then
             ce = False
             DwmIsCompositionEnabled(ce)
             If ce = True Then
