@@ -112,9 +112,10 @@ Module General
     Public Function GetAdvertUrl(filePath As String) As String
         If CheckConn.IsConnected Then
             Try
-                Dim wc As New System.Net.WebClient
-                Dim bytes As String = wc.DownloadString(filePath)
-                Return bytes
+                Using wc As New System.Net.WebClient
+                    Dim bytes As String = wc.DownloadString(filePath)
+                    Return bytes
+                End Using
             Catch ex As Exception
                 Return Nothing
             End Try
