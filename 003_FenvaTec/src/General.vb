@@ -85,9 +85,9 @@ Module General
     End Function
 
     Public Function isWindows7() As Boolean
-        If My.Computer.Info.OSVersion < "6.1" Then
+        If Environment.OSVersion.Version < New Version(6, 1) Then
             Return False
-        ElseIf My.Computer.Info.OSVersion >= "6.1" Then
+        ElseIf Environment.OSVersion.Version >= New Version(6, 1) Then
             Return True
         Else
             Return False
