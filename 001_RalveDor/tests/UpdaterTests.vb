@@ -75,9 +75,9 @@ Public Class UpdaterTests
     Private ReadOnly Server As New FileServer
     Private ReadOnly Made As New List(Of String) From {"settings.xml", "updates.xml", "ran.flag", "_big.bin"}
 
-    Private Sub Settings(version As Integer, Optional run As String = "")
+    Private Sub Settings(version As Integer, Optional run As String = "", Optional kill As String = "")
         File.WriteAllText(Path.Combine(Dir, "settings.xml"),
-            "<settings><setup><url>" & Server.Url & "</url><title>Updater</title><killprocess></killprocess>" &
+            "<settings><setup><url>" & Server.Url & "</url><title>Updater</title><killprocess>" & kill & "</killprocess>" &
             "<runapplication>" & run & "</runapplication></setup><updates><version>" & version & "</version></updates></settings>")
     End Sub
 
@@ -154,6 +154,32 @@ Public Class UpdaterTests
         Dim form = Run(AddressOf Finished)
         Assert.Equal("All updates were successfull", form.message.Text)
         Assert.Equal(0, form.updatesListview.Items(1).ImageIndex)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub UpdateRunEndsTheProcessTheSettingsName()
+        Dim program = Path.Combine(Dir, "updprobe")
+        File.Copy("/bin/sleep", program, True)
+        Made.Add("updprobe")
+        Dim running = Process.Start(program, "60")
+        Settings(1, kill:="updprobe")
+        Updates("one.txt", "2")
+        Dim form = Run(AddressOf Finished)
+        Assert.True(running.WaitForExit(10000))
+        form.Close()
+    End Sub
+
+    ' An entry without a file name stops the reading of the list: nothing is downloaded and the version stays.
+    <Fact>
+    Public Sub UpdateListItCannotReadInstallsNothing()
+        Settings(1)
+        Updates("one.txt", "2")
+        Server.Files("updates.xml") = Server.Files("updates.xml").Replace("</updates>", "<files><version>3</version></files></updates>")
+        Dim form = Run(Function(f) f.message.Text <> "" AndAlso f.message.Text <> "New files")
+        Assert.NotEqual("All updates were successfull", form.message.Text)
+        Assert.Equal({"updates.xml"}, Server.Requests.ToArray())
+        Assert.Equal("1", Version())
         form.Close()
     End Sub
 
