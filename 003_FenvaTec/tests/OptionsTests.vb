@@ -252,7 +252,7 @@ Public Class RalveDorLiteTests
 End Class
 
 ' Job 3 and the scan without an addons folder: the add-ons are looked up beside the program
-' (here the test host's base folder, which is also its working folder).
+' (here the test host's base folder), also when the program runs in another working folder.
 Public Class AddonTests
     Inherits OptionsTest
     Private ReadOnly Folder As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "addons")
@@ -273,6 +273,7 @@ Public Class AddonTests
     Public Sub AddonsAreListedTestedAndRun()
         Dim first = MakeAddon("Tape Echo"), second = MakeAddon("Night Mode")
         Dim form = Start()
+        Environment.CurrentDirectory = Path.GetTempPath()
         InOptions(form.btnAddon,
             Sub(o)
                 Assert.Same(o.tabAddons, o.tabcOptions.SelectedTab)
@@ -304,6 +305,7 @@ Public Class AddonTests
 
     Public Overrides Sub Dispose()
         MyBase.Dispose()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         For Each addon In Made
             Directory.Delete(addon, True)
         Next

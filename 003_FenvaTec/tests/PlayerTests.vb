@@ -21,6 +21,7 @@ Public Class StartTests
         Assert.True(form.pbAdvert.Visible)
         Assert.NotNull(form.pbAdvert.Image)
         Assert.Contains("/player/promo/player.mimg", Stub.Requests())
+        Assert.False(FenvaTec.My.MySettings.Default.CallSettingsUpgrade)
     End Sub
 
     <Fact>
@@ -69,8 +70,10 @@ Public Class PlaybackTests
         form.OpnFile(Song(30))
         Assert.True(Pump(Function() form.sbProcess.Value > 0))
         form.btnPlay_Click(Nothing, EventArgs.Empty)
+        Assert.Equal("Play", form.btnPlay.Text)
         Assert.True(Pump(Function() form.ctlPlayer.State = VlcState.Paused AndAlso form.btnPlay.Text = "Play"))
         form.btnPlay_Click(Nothing, EventArgs.Empty)
+        Assert.Equal("Pause", form.btnPlay.Text)
         Assert.True(Pump(Function() form.ctlPlayer.State = VlcState.Playing AndAlso form.btnPlay.Text = "Pause"))
         form.btnStop_Click(Nothing, EventArgs.Empty)
         Assert.True(Pump(Function() form.sbProcess.Value = 0 AndAlso Not form.sbProcess.Enabled))
