@@ -243,7 +243,7 @@ Public Class UpdaterTests
         Assert.Equal("1", Version())
     End Sub
 
-    ' Issue 11: a cancelled download leaves the installed file as it was.
+    ' A cancelled download leaves the installed file as it was.
     <Fact>
     Public Sub ClosingDuringADownloadKeepsTheInstalledFile()
         File.WriteAllText(Path.Combine(Dir, "big.bin"), "the installed big.bin")
@@ -255,7 +255,7 @@ Public Class UpdaterTests
         Assert.Equal("the installed big.bin", File.ReadAllText(Path.Combine(Dir, "big.bin")))
     End Sub
 
-    ' Issue 11: closed during a download, the updater started as the program starts (its MyApplication) ends.
+    ' Closed during a download, the updater started as the program starts (its MyApplication) ends.
     <Fact>
     Public Sub ClosingDuringADownloadEndsTheUpdater()
         Settings(1)

@@ -85,7 +85,7 @@ namespace Cyravo.Tests
             return grabber;
         }
 
-        // Job 5: each grabber returns the lyrics of a tagged file from the stand-in.
+        // Each grabber returns the lyrics of a tagged file from the stand-in.
         [Theory]
         [InlineData(typeof(LeosLyricsGrabber))]
         [InlineData(typeof(LyrDBGrabber))]

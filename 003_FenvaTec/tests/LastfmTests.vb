@@ -82,7 +82,6 @@ Public MustInherit Class ScrobbleTest
     End Sub
 End Class
 
-' Jobs 1 to 3.
 Public Class LastfmTests
     Inherits ScrobbleTest
     Implements IClassFixture(Of WebStub)

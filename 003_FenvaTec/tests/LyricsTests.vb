@@ -1,7 +1,7 @@
 Imports System.Threading
 Imports VideoLan
 
-' The lyrics tab (issue 8): its handlers and the Lyrics module against the web stand-in.
+' The lyrics tab: its handlers and the Lyrics module against the web stand-in.
 Public Class LyricsTests
     Inherits PlayerTest
     Implements IClassFixture(Of WebStub)

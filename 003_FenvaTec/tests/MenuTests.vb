@@ -3,7 +3,7 @@ Imports CoreAudio
 Imports Microsoft.WindowsAPICodePack.Taskbar
 Imports VideoLan
 
-' Issue 7: the player's remaining menus, tray items and windows, through frmMain's handlers as joined.
+' The player's remaining menus, tray items and windows, through frmMain's handlers as joined.
 Public Class MenuTests
     Inherits PlayerTest
     Implements IClassFixture(Of WebStub)
@@ -19,7 +19,7 @@ Public Class MenuTests
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
     End Sub
 
-    ' Job 1: the audio control below the main window, the device's volume, Options' stick and on-top.
+    ' The audio control below the main window, the device's volume, Options' stick and on-top.
     <Fact>
     Public Sub AudioControlShowsBelowThePlayerWithTheDeviceVolumeAndSetsIt()
         FenvaTec.My.MySettings.Default.EACStick = True
@@ -43,7 +43,7 @@ Public Class MenuTests
         Assert.True(FenvaTec.My.MyProject.Forms.frmAudioControl.Visible)
     End Sub
 
-    ' Job 2: the key goes to the licence server, whose stand-in refuses every https connection.
+    ' The key goes to the licence server, whose stand-in refuses every https connection.
     <Fact>
     Public Sub ActivatePremiumAsksTheLicenceServerWhichRefuses()
         Dim form = Start()
@@ -59,7 +59,7 @@ Public Class MenuTests
         Assert.Contains("CONNECT licensing.example:443", Stub.Requests())
     End Sub
 
-    ' Job 3: the connection check on its own thread, and the speed from the stand-in's 1024 KB file.
+    ' The connection check on its own thread, and the speed from the stand-in's 1024 KB file.
     <Fact>
     Public Sub InternetCheckAndSpeedShowTheirResults()
         Dim form = Start()
@@ -79,7 +79,7 @@ Public Class MenuTests
         Assert.Contains("GET http://speedtest.example/1024.stf", Stub.Requests())
     End Sub
 
-    ' Job 4: Updates starts updater/RalveDor.exe beside the player, in its folder, and closes the player
+    ' Updates starts updater/RalveDor.exe beside the player, in its folder, and closes the player
     ' (a script stands in for the updater here, so that its start can be seen).
     <Fact>
     Public Sub UpdatesStartsTheUpdaterInItsFolderAndClosesThePlayer()
@@ -99,7 +99,7 @@ Public Class MenuTests
         Directory.Delete(dir, True)
     End Sub
 
-    ' Job 5: Open Folder plays the folder's files in turn; the disc button and Open Network play through the
+    ' Open Folder plays the folder's files in turn; the disc button and Open Network play through the
     ' engine; Advanced Open (left disabled by the designer) opens the file dialog.
     <Fact>
     Public Sub OpenFolderDiscNetworkAndAdvancedOpen()
@@ -131,7 +131,7 @@ Public Class MenuTests
         Assert.True(fileDialog)
     End Sub
 
-    ' Issue 12: every song of the folder plays past files that aren't songs; a file opened by hand ends the folder's play.
+    ' Every song of the folder plays past files that aren't songs; a file opened by hand ends the folder's play.
     <Fact>
     Public Sub OpenFolderPlaysEverySongPastOtherFilesUntilAFileIsOpenedByHand()
         Dim form = Start()
@@ -153,7 +153,7 @@ Public Class MenuTests
         Directory.Delete(dir, True)
     End Sub
 
-    ' Job 6: About shows the advert; the cover shows large and a click on it gives the window back; the advert,
+    ' About shows the advert; the cover shows large and a click on it gives the window back; the advert,
     ' Buy Now, Feedback, Remote Help, the video icon and the file name hand an address or folder to the shell,
     ' which has no browser or file manager here (Mono throws Win32Exception).
     <Fact>
@@ -176,7 +176,7 @@ Public Class MenuTests
         Next
     End Sub
 
-    ' Job 7: entering the Home, Player and YouTube tabs sizes the window as the Podcasts tab does, leaving YouTube
+    ' Entering the Home, Player and YouTube tabs sizes the window as the Podcasts tab does, leaving YouTube
     ' gives the size back; the tray icon's double click brings the window back and the tray's Exit closes it.
     <Fact>
     Public Sub TabsSizeTheWindowAndTheTrayBringsItBackAndExits()
@@ -197,7 +197,7 @@ Public Class MenuTests
         Assert.True(form.IsDisposed)
     End Sub
 
-    ' Issue 12: leaving YouTube gives back the size from before entering it; the Lyrics tab sizes the window as the others do.
+    ' Leaving YouTube gives back the size from before entering it; the Lyrics tab sizes the window as the others do.
     <Fact>
     Public Sub LeavingYouTubeGivesBackItsSizeAndLyricsSizesTheWindow()
         Dim form = Start()
@@ -210,7 +210,7 @@ Public Class MenuTests
         Assert.Equal(New Size(625, 526), form.Size)
     End Sub
 
-    ' Job 8: Control TaskBar (hidden by the designer) shows frmWinTaskDemo, whose tasks call user32 (Mono has
+    ' Control TaskBar (hidden by the designer) shows frmWinTaskDemo, whose tasks call user32 (Mono has
     ' no FindWindow); MyWn Radio shows frmMywnMusicStreamer, which plays the typed address.
     <Fact>
     Public Sub ControlTaskBarAndMywnRadioShowTheirWindows()
@@ -228,7 +228,7 @@ Public Class MenuTests
         Assert.Equal(VlcState.Playing, form.ctlPlayer.State)
     End Sub
 
-    ' Job 9: the Windows 7 thumbnail buttons (Handler), clicked as the taskbar would click them, reach
+    ' The Windows 7 thumbnail buttons (Handler), clicked as the taskbar would click them, reach
     ' btnOpen_Click, btnPlay_Click and btnStop_Click.
     <Fact>
     Public Sub ThumbnailButtonsReachOpenPlayAndStop()

@@ -17,7 +17,7 @@ Public Class NamedPictures
     End Function
 End Class
 
-' Issue 6: the Options window, opened from the player's menu as the user opens it.
+' The Options window, opened from the player's menu as the user opens it.
 Public MustInherit Class OptionsTest
     Inherits PlayerTest
     Private Shared ReadOnly Pictures As FieldInfo = GetType(FenvaTec.My.Resources.Resources).GetField("resourceMan", BindingFlags.NonPublic Or BindingFlags.Static)
@@ -80,7 +80,7 @@ Public MustInherit Class OptionsTest
     End Sub
 End Class
 
-' Job 1: each option is saved at once, acts on the player at once, and shows when the window opens again.
+' Each option is saved at once, acts on the player at once, and shows when the window opens again.
 Public Class OptionsSaveTests
     Inherits OptionsTest
     Implements IClassFixture(Of WebStub)
@@ -147,7 +147,7 @@ End Class
 Public Class OptionsTests
     Inherits OptionsTest
 
-    ' Job 2: each theme sets its preview, the palette and the no-cover picture, and SetTheme applies it at the next start.
+    ' Each theme sets its preview, the palette and the no-cover picture, and SetTheme applies it at the next start.
     <Theory>
     <InlineData("Default", "fenvatec_default", "ThemeWhite", "resNocoverartblack")>
     <InlineData("NewBlue", "fenvatec_newblue", "PaletteSparkleBlue", "resNocoverartwhite")>
@@ -185,7 +185,7 @@ Public Class OptionsTests
         Assert.Equal({"tabPlayer", "tabHome", "tabPodcasts", "tabYouTube", "tabLyrics"}, before)
     End Sub
 
-    ' Issue 12: Show Media Info and Enable Close Button, on at first, turned off leave the status bar's media info and the full
+    ' Show Media Info and Enable Close Button, on at first, turned off leave the status bar's media info and the full
     ' screen Close overlay hidden.
     <Fact>
     Public Sub MediaInfoAndFullscreenCloseOffHideTheFileInfoAndTheCloseOverlay()
@@ -215,7 +215,7 @@ Public Class OptionsTests
     End Sub
 End Class
 
-' Issue 11: Run RalveDor Lite, with the settings.xml the build ships beside the program (put where the updater
+' Run RalveDor Lite, with the settings.xml the build ships beside the program (put where the updater
 ' looks, the test host's folder), checks the stand-in's update host again on each run.
 Public Class RalveDorLiteTests
     Inherits OptionsTest
@@ -251,7 +251,7 @@ Public Class RalveDorLiteTests
     End Sub
 End Class
 
-' Job 3 and the scan without an addons folder: the add-ons are looked up beside the program
+' Add-ons, and the scan without an addons folder: the add-ons are looked up beside the program
 ' (here the test host's base folder), also when the program runs in another working folder.
 Public Class AddonTests
     Inherits OptionsTest

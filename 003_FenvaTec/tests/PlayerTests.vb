@@ -1,6 +1,6 @@
 Imports VideoLan
 
-' Job 1: the start.
+' The start.
 Public Class StartTests
     Inherits PlayerTest
     Implements IClassFixture(Of WebStub)
@@ -49,7 +49,7 @@ Public Class OfflineStartTests
     End Sub
 End Class
 
-' Jobs 2 and 3: open, play, pause, stop, the end of a file, full screen, volume and mute.
+' Open, play, pause, stop, the end of a file, full screen, volume and mute.
 Public Class PlaybackTests
     Inherits PlayerTest
 
@@ -112,7 +112,7 @@ Public Class PlaybackTests
         Assert.Equal(30, form.ctlPlayer.Audio.Volume)
     End Sub
 
-    ' Issue 12: after the volume slider has moved (sound back), Mute mutes again.
+    ' After the volume slider has moved (sound back), Mute mutes again.
     <Fact>
     Public Sub AfterTheSliderMovedMuteMutes()
         Dim form = Start()
