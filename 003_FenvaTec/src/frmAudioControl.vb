@@ -29,7 +29,7 @@ Public Class frmAudioControl
         End If
     End Sub
 
-        Private Sub frmEAC_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Private Sub frmAudioControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
             ' The window is forced on top while loading; the final state comes from EacOnTop
             ' below.
             Me.TopMost = True
@@ -85,7 +85,7 @@ Public Class frmAudioControl
         End If
     End Sub
 
-    Private Sub frmEAC_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub frmAudioControl_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         RemoveHandler device.AudioEndpointVolume.OnVolumeNotification, AddressOf AudioEndpointVolume_OnVolumeNotification
         ' When started with /eac, closing this window also ends the main form.
         If My.Application.CommandLineArgs.Contains("/eac") Then
