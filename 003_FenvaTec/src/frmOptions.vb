@@ -99,21 +99,19 @@ Public Class frmOptions
         ElseIf My.Settings.TabYouTube = False Then
             cbYouTube.Checked = False
         End If
-        Dim rr1 As String = My.Settings.VideoPro
         Dim index_1 As Integer
         ' FindString returns the first item whose text starts with the saved value, ignoring case,
         ' or -1 if none does. For example, "last" finds "last.fm".
-        index_1 = cbVideoPro.FindString(rr1)
-        If index_1 = -1 Then
+        index_1 = cbVideoPro.FindString(My.Settings.VideoPro)
+        If index_1 = ListBox.NoMatches Then
             MessageBox.Show("Item is not a available Video Provider")
         Else
             ' Selecting the item raises SelectedIndexChanged, which saves the provider again and
             ' sets frmMain's provider icon.
             cbVideoPro.SetSelected(index_1, True)
         End If
-        Dim rr0 As String = My.Settings.Theme
         Dim indexT As Integer
-        indexT = cbTheme.FindString(rr0)
+        indexT = cbTheme.FindString(My.Settings.Theme)
         If indexT = -1 Then
             MessageBox.Show("Theme is not a available")
         Else
@@ -126,8 +124,8 @@ Public Class frmOptions
         If FmLoad = False Then
             ' The scan runs on its own thread, so Load goes on without waiting for the directory
             ' reads.
-            Dim vn2 As New Thread(AddressOf AddonLookup)
-            vn2.Start()
+            Dim addonLookupThread As New Thread(AddressOf AddonLookup)
+            addonLookupThread.Start()
             FmLoad = True
         End If
         If My.Settings.ErrorReporting = True Then
@@ -187,13 +185,7 @@ Public Class frmOptions
         ElseIf cbILTL.Checked = False Then
             ' Turning the option off sends these empty values, with the last flag False, to
             ' frmMain.SetMusicInfo.
-            Dim s1 As String = ""
-            Dim s2 As String = ""
-            Dim s3 As String = ""
-            Dim s4 As String = Nothing
-            Dim s5 As String = "{1} - {0}"
-            Dim s6 As Boolean = False
-            frmMain.SetMusicInfo(s1, s2, s3, s4, s5, s6)
+            frmMain.SetMusicInfo("", "", "", Nothing, "{1} - {0}", False)
             My.Settings.WLMi = False
             My.Settings.Save()
         End If
@@ -541,16 +533,16 @@ Public Class frmOptions
         End If
     End Sub
     ''' <summary>
-    ''' Any edit of the password box enables Save, whatever this handler's name says.
+    ''' Any edit of the password box enables Save.
     ''' </summary>
-    Private Sub txtLastfmuser_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLastfmpass.TextChanged
+    Private Sub txtLastfmpass_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLastfmpass.TextChanged
         btnSave.Enabled = True
 
     End Sub
     ''' <summary>
     ''' Changing the user name clears the password. That clearing raises the password handler too.
     ''' </summary>
-    Private Sub txtLastfmuser_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLastfmuser.TextChanged
+    Private Sub txtLastfmuser_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLastfmuser.TextChanged
         btnSave.Enabled = True
         txtLastfmpass.Text = ""
     End Sub
