@@ -114,7 +114,7 @@ Public Class frmMain
         Try
             Dim dsFiles As DataSet = New DataSet
             Dim Filename As String = Application.StartupPath & "\updates.xml"
-            Dim intID As Integer
+            Dim intFileCount As Integer
             Dim intVersion As Integer
             Dim item As pelvifen.http_downloaderItem
             Dim lvItem As ListViewItem
@@ -149,7 +149,7 @@ Public Class frmMain
                             lvItem = updatesListview.Items.Add(GetFilename(CStr(row.Item("filename"))))
                             lvItem.SubItems.Add(GetPath(CStr(row.Item("filename"))))
 
-                            intID = intID + 1
+                            intFileCount = intFileCount + 1
 
                             If intVersion > _Version Then
                                 _Version = intVersion
@@ -158,12 +158,12 @@ Public Class frmMain
 
                         Application.DoEvents()
 
-                        _FilesToDownload = intID
+                        _FilesToDownload = intFileCount
                     Next
                 End If
             End If
 
-            Return intID
+            Return intFileCount
         Catch ex As Exception
             Console.WriteLine(ex.ToString)
             message.Text = ex.Message

@@ -9,19 +9,19 @@ Module General
     Public Function MD5Hash(ByVal strToEncrypt As String) As String
         Dim bytes() As Byte
         Dim temp As Byte()
-        Dim ascii As New System.Text.UTF8Encoding()
+        Dim utf8 As New System.Text.UTF8Encoding()
         Dim md5 As MD5CryptoServiceProvider
         Dim encstr As String
 
-        bytes = ascii.GetBytes(strToEncrypt)
+        bytes = utf8.GetBytes(strToEncrypt)
         md5 = New MD5CryptoServiceProvider
         temp = md5.ComputeHash(bytes)
 
         encstr = ""
-        Dim vtint As Integer = 0
-        While (vtint < temp.Length)
-            encstr += Convert.ToString(temp(vtint), 16).PadLeft(2, "0"c)
-            vtint = vtint + 1
+        Dim i As Integer = 0
+        While (i < temp.Length)
+            encstr += Convert.ToString(temp(i), 16).PadLeft(2, "0"c)
+            i = i + 1
         End While
 
         Return encstr.PadLeft(32, "0"c)

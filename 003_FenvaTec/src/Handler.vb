@@ -8,7 +8,7 @@ Public Class Handler
 
     Public buttonFullscreen As Microsoft.WindowsAPICodePack.Taskbar.ThumbnailToolbarButton
 
-    Sub New(ByVal sender As frmMain)
+    Sub New(ByVal mainForm As frmMain)
         ' Buttons are built only when this check passes. Otherwise every button field stays
         ' Nothing, so check before use.
         If General.isWindows7 = True Then
@@ -18,12 +18,12 @@ Public Class Handler
 
 
             'now link it to sub or function or whatever you want it to do here.
-            AddHandler buttonPlay.Click, AddressOf sender.btnPlay_Click
+            AddHandler buttonPlay.Click, AddressOf mainForm.btnPlay_Click
 
 
             Me.buttonStop = New Microsoft.WindowsAPICodePack.Taskbar.ThumbnailToolbarButton(My.Resources.icoStop, "Stop")
 
-            AddHandler buttonStop.Click, AddressOf sender.btnStop_Click
+            AddHandler buttonStop.Click, AddressOf mainForm.btnStop_Click
 
 
             ' open button
@@ -31,7 +31,7 @@ Public Class Handler
 
 
             'now link it to sub or function or whatever you want it to do here.
-            AddHandler buttonOpen.Click, AddressOf sender.btnOpen_Click
+            AddHandler buttonOpen.Click, AddressOf mainForm.btnOpen_Click
 
 
         End If

@@ -341,11 +341,11 @@ Public Module LastfmScrobbler
                 For Each Song As KeyValuePair(Of Long, BasicSongData) In ScrobblingCache
                     n += 1
                     If n > NumberOfTracksToSubmit Then Exit For
-                    Dim BData2 As BasicSongData = Song.Value
-                    Dim SongNumber As Integer = Val(BData2.TrackNumber)
-                    SubmitingTracks &= String.Format("&a[{0}]=" & URLEncode(BData2.Artist) & _
-                    "&t[{0}]=" & URLEncode(BData2.TrackName) & "&i[{0}]=" & BData2.UnixTimestampTrackStartedPlaying & _
-                    "&o[{0}]=P&r[{0}]=&l[{0}]=" & BData2.LengthInSeconds & "&b[{0}]=" & URLEncode(BData2.Album) & _
+                    Dim QueuedSongData As BasicSongData = Song.Value
+                    Dim SongNumber As Integer = Val(QueuedSongData.TrackNumber)
+                    SubmitingTracks &= String.Format("&a[{0}]=" & URLEncode(QueuedSongData.Artist) & _
+                    "&t[{0}]=" & URLEncode(QueuedSongData.TrackName) & "&i[{0}]=" & QueuedSongData.UnixTimestampTrackStartedPlaying & _
+                    "&o[{0}]=P&r[{0}]=&l[{0}]=" & QueuedSongData.LengthInSeconds & "&b[{0}]=" & URLEncode(QueuedSongData.Album) & _
                     "&n[{0}]=" & SongNumber & "&m[{0}]=", n - 1)
                     SendedSongs.Add(Song.Key)
                 Next

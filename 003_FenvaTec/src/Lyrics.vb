@@ -103,8 +103,8 @@ Module Lyrics
         Else
             Dim SaveLyric As New SaveLyricThread
             SaveLyric._Tag = context
-            Dim tID As New Thread(AddressOf SaveLyric.Save)
-            tID.Start()
+            Dim saveThread As New Thread(AddressOf SaveLyric.Save)
+            saveThread.Start()
         End If
     End Sub
     Sub ClearLyricsTag(ByVal context As TagLib.File)
@@ -114,8 +114,8 @@ Module Lyrics
         Else
             Dim ClearLyric As New ClearLyricThread
             ClearLyric._Tag = context
-            Dim tID As New Thread(AddressOf ClearLyric.Save)
-            tID.Start()
+            Dim saveThread As New Thread(AddressOf ClearLyric.Save)
+            saveThread.Start()
         End If
     End Sub
 End Module

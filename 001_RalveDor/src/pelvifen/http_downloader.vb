@@ -44,7 +44,7 @@ Public Class http_downloader
         Dim ex As Exception
         Dim TotalBytesToRead As Integer
         Dim FileDownloadFailed As Boolean = False
-        Dim RetValue As Boolean = False
+        Dim AnyFileDownloadFailed As Boolean = False
         For Each DownloadUrlItem As http_downloaderItem In _http_collection_items
             Try
                 FileDownloadFailed = False
@@ -97,7 +97,7 @@ Public Class http_downloader
                 RaiseEvent DownloadFailed(DownloadUrlItem, Err.Description)
                 Application.DoEvents()
                 FileDownloadFailed = True
-                RetValue = True
+                AnyFileDownloadFailed = True
             End Try
             If FileDownloadFailed = False And _Cancel = False Then
                 Application.DoEvents()
@@ -117,7 +117,7 @@ Public Class http_downloader
         End If
         ' RaiseEvent
         RaiseEvent DownloadComplete()
-        If RetValue = True Then Return False
+        If AnyFileDownloadFailed = True Then Return False
         Return True
     End Function
 
