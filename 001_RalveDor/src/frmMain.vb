@@ -182,8 +182,6 @@ Public Class frmMain
 
         LoadSettings()
 
-        Dim Version As String = My.Computer.Info.OSVersion
-
         Panel1.Hide()
 
         Me.randomValue = generator.Next(10, 999999)

@@ -99,8 +99,7 @@ Module General
             Try
                 Using wc As New System.Net.WebClient
                     Dim bytes() As Byte = wc.DownloadData(filePath)
-                    Dim ms As New System.IO.MemoryStream(bytes)
-                    Return Image.FromStream(ms)
+                    Return Image.FromStream(New System.IO.MemoryStream(bytes))
                 End Using
             Catch ex As Exception
                 Return Nothing
@@ -113,8 +112,7 @@ Module General
         If CheckConn.IsConnected Then
             Try
                 Using wc As New System.Net.WebClient
-                    Dim bytes As String = wc.DownloadString(filePath)
-                    Return bytes
+                    Return wc.DownloadString(filePath)
                 End Using
             Catch ex As Exception
                 Return Nothing

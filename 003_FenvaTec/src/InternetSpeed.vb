@@ -9,7 +9,6 @@ Friend Module InternetSpeed
     ''' </summary>
     Public Function MeasureDownloadSpeed() As Object
         Dim endTime As Double
-        Dim result As Object
         Dim rate, seconds, roundedSeconds, startTime As Double
         Dim address As New Uri("http://speedtest.example/1024.stf")
         Using client As New WebClient()
@@ -20,8 +19,7 @@ Friend Module InternetSpeed
         seconds = Math.Floor(endTime - startTime) / 1000
         roundedSeconds = Math.Round(seconds, 0)
         rate = Math.Round(1024 / seconds)
-        result = "1mb download: " & vbTab & roundedSeconds & " secs (" & seconds & "secs)" & vbCrLf & "Download rate: " & vbTab & rate & " kb/sec"
-        Return result
+        Return "1mb download: " & vbTab & roundedSeconds & " secs (" & seconds & "secs)" & vbCrLf & "Download rate: " & vbTab & rate & " kb/sec"
     End Function
 
 End Module

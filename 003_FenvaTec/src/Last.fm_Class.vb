@@ -36,7 +36,7 @@ Public Module LastfmScrobbler
     ''' </summary>
     Function GetUnixTimeSpamp(ByVal Fecha As DateTime) As Long
         Dim unixEpoch As New DateTime(1970, 1, 1, 0, 0, 0, 0)
-        Return (CType(Fecha.ToUniversalTime - unixEpoch, TimeSpan)).TotalSeconds
+        Return (Fecha.ToUniversalTime - unixEpoch).TotalSeconds
     End Function
 
     'Exits Succesfully , Tries to Handshake
@@ -96,15 +96,12 @@ Public Module LastfmScrobbler
                                 HardFailureCounter = 0
                                 Log = Log & vbCrLf & "Authentication Successfull with username: " & UserName & ": OK"
                             Case "BANNED"
-                                Dim PreviusAlreadyWarnedAboutUpdateApplication As Boolean = AlreadyWarnedAboutUpdateApplication
                                 AlreadyWarnedAboutUpdateApplication = True
                                 Log = Log & vbCrLf & "Authentication Unsuccessfull please update you RenreLin Cyravo : BANNED"
                             Case "BADAUTH"
-                                Dim PreviusProvadoUltimoLastfmUsernameAndPasswordAndFailed As Boolean = ProvadoUltimoLastfmUsernameAndPasswordAndFailed
                                 ProvadoUltimoLastfmUsernameAndPasswordAndFailed = True
                                 Log = Log & vbCrLf & "Authentication Unsuccessfull with username: " & UserName & ": BADAUTH"
                             Case "BADTIME"
-                                Dim PreviusAlreadyWarnedAboutSystemClock As Boolean = AlreadyWarnedAboutSystemClock
                                 AlreadyWarnedAboutSystemClock = True
                                 Log = Log & vbCrLf & "Authentication Unsuccessfull you system clock is not the correct time : BADTIME"
                             Case Else
