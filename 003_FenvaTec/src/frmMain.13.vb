@@ -59,9 +59,9 @@ Partial Public Class frmMain
         My.Settings.Reload()
         'Autoupdate
         'Checks to see if the interval has elapsed since the last update check
-        Dim ODT = My.Settings.LastUpdate + My.Settings.UpdateInterval
+        Dim nextCheckDue = My.Settings.LastUpdate + My.Settings.UpdateInterval
         'Installs updates
-        If My.Settings.AutoUpdate = True AndAlso ODT <= SystemTD AndAlso CheckConn.IsConnected = True Then
+        If My.Settings.AutoUpdate = True AndAlso nextCheckDue <= SystemTD AndAlso CheckConn.IsConnected = True Then
             ' Random.Next excludes the upper bound, so the id is a 7 to 9 digit number, e.g.
             ' ?id=4821733. It makes each request URL different.
             wbAutoUpdate.Navigate("http://update.example/player/update/version/?id=" & RandomClass.Next(1000000, 999999999))
@@ -219,9 +219,9 @@ Partial Public Class frmMain
                 ' Find window...
                 nMsgrHwnd = FindWindowEx(0, nMsgrHwnd, "MsnMsgrUIManager", vbNullString)
                 If nMsgrHwnd > 0 Then
-                    ' &H4A is WM_COPYDATA. SendMessage waits for the receiver, so sUpdate and cds
-                    ' stay in scope while it reads them.
-                    SendMessage(nMsgrHwnd, &H4A, 0, VarPtr(cds))
+                    ' SendMessage waits for the receiver, so sUpdate and cds stay in scope while it
+                    ' reads them.
+                    SendMessage(nMsgrHwnd, WM_COPYDATA, 0, VarPtr(cds))
                 End If
             Loop While nMsgrHwnd <> 0
         End If
@@ -234,7 +234,6 @@ Partial Public Class frmMain
 
     Sub VlcPlayer_PositionChanged(ByVal sender As Object, ByVal e As VideoLan.PositionChangedEventArgs)
         'Cross Thread Operation
-        Dim TotalTime As String
         If InvokeRequired Then
             ' BeginInvoke queues the same handler on the UI thread and returns without waiting, so
             ' the update may run after a newer event has arrived.
@@ -249,11 +248,9 @@ Partial Public Class frmMain
                 If isWindows7() = True And My.Settings.Windows7 = True Then
                     TaskbarManager.Instance.SetProgressValue(Convert.ToInt32(ctlPlayer.Position * 10000), 10000)
                 End If
-                Dim TVar As Long = ctlPlayer.Time
                 ' Time and Length are in milliseconds. 95000 ms becomes 95 seconds before
                 ' formatting.
-                TotalTime = TimeString(TVar / 1000) & " / " & TimeString(ctlPlayer.Length / 1000)
-                tagTime.Text = TotalTime
+                tagTime.Text = TimeString(ctlPlayer.Time / 1000) & " / " & TimeString(ctlPlayer.Length / 1000)
                 btnStopn.Enabled = True
             End If
         End If
@@ -373,7 +370,7 @@ Partial Public Class frmMain
 
     Private Sub wbAutoUpdate_Navigated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserNavigatedEventArgs) Handles wbAutoUpdate.Navigated
         ' Compares the dot-separated parts as numbers, so "1.10" is newer than "1.9".
-        If IsNewerVersion(aUpdate, wbAutoUpdate.DocumentText) Then
+        If IsNewerVersion(InstalledVersion, wbAutoUpdate.DocumentText) Then
             frmRalveDor.ShowDialog()
         End If
         ' Stamped after every completed navigation, whether or not a newer version was found, so
@@ -405,9 +402,9 @@ Partial Public Class frmMain
     End Sub
 
     Public Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click, niOpen.Click, btnOpenMenu.Click, btnOpenn.Click, btnAdvOpenMenu.Click
-        Dim AIOResult As Integer = diaOpenFile.ShowDialog
+        Dim openResult As Integer = diaOpenFile.ShowDialog
 
-        If AIOResult = DialogResult.Cancel Then
+        If openResult = DialogResult.Cancel Then
         Else
             OpnFile(diaOpenFile.FileName)
         End If
@@ -506,10 +503,10 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub btnInternetCheck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInternetCheck.Click, niInternetCheck.Click
-        Dim frmInCheck As New InternetSettingsThread
-        frmInCheck.InCheck = frmNetCheck
+        Dim netCheckRunner As New InternetSettingsThread
+        netCheckRunner.InCheck = frmNetCheck
         ' The network check form runs on its own thread.
-        Dim InternetThread As New Thread(AddressOf frmInCheck.ShowForm)
+        Dim InternetThread As New Thread(AddressOf netCheckRunner.ShowForm)
         InternetThread.Start()
 
     End Sub

@@ -52,7 +52,7 @@ Partial Public Class frmMain
     ''' could seed them from the same clock tick and repeat values.
     ''' </summary>
     Dim RandomClass As New System.Random
-    Private aUpdate As String = My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.Build & "." & My.Application.Info.Version.Revision
+    Private InstalledVersion As String = My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.Build & "." & My.Application.Info.Version.Revision
     Private RandomNumber As Integer
     Private Song As New BasicSongData
     Private HardFailure As Boolean = False
