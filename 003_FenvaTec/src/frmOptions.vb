@@ -369,8 +369,7 @@ Public Class frmOptions
             ' Catch message.
             Dim aFolder As String = diNameArray(lbAddons.SelectedIndex)
             Dim aFile As String
-            ' This path is built on the same BaseDirectory that AddonLookup scans.
-            aFile = My.Computer.FileSystem.ReadAllText(AppDomain.CurrentDomain.BaseDirectory & "\addons\" & aFolder & "\addon.file")
+            aFile = My.Computer.FileSystem.ReadAllText(AddonFolder(aFolder) & "\addon.file")
             MessageBox.Show(aFolder & " | " & aFile & vbNewLine & "Add-on Verification: OK", "Add-on Test System", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
             MessageBox.Show("Please install an add-on before pressing this button", "Add-on Test System", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -390,7 +389,7 @@ Public Class frmOptions
             ' With 3 subfolders the slots are 0 to 3, and the last one stays Nothing.
             ReDim diNameArray(di.GetDirectories().Length)
             For Each dra In di.GetDirectories()
-                addonInfo = My.Computer.FileSystem.ReadAllText(AppDomain.CurrentDomain.BaseDirectory & "\addons\" & dra.Name & "\addon.name")
+                addonInfo = My.Computer.FileSystem.ReadAllText(AddonFolder(dra.Name) & "\addon.name")
                 lbAddons.Invoke(New Action(Sub() lbAddons.Items.Add(addonInfo)))
                 ' Each folder name goes in at the same index as the list item added just before
                 ' it, so diNameArray(lbAddons.SelectedIndex) is the folder behind the selected
@@ -402,6 +401,13 @@ Public Class frmOptions
 
         End Try
     End Sub
+    ''' <summary>
+    ''' One add-on's folder under BaseDirectory\addons, where AddonLookup finds it, whatever the
+    ''' working directory.
+    ''' </summary>
+    Private Function AddonFolder(ByVal name As String) As String
+        Return AppDomain.CurrentDomain.BaseDirectory & "\addons\" & name
+    End Function
 #End Region
 
 #Region "Options - Error Reporting"
@@ -441,10 +447,10 @@ Public Class frmOptions
         Try
             Dim aFolder As String = diNameArray(lbAddons.SelectedIndex)
             Dim aFile As String
-            aFile = My.Computer.FileSystem.ReadAllText(AppDomain.CurrentDomain.BaseDirectory & "\addons\" & aFolder & "\addon.file")
+            aFile = My.Computer.FileSystem.ReadAllText(AddonFolder(aFolder) & "\addon.file")
             ' The text of addon.file is joined onto the folder path and started through the shell
             ' as it stands.
-            Process.Start(AppDomain.CurrentDomain.BaseDirectory & "\addons\" & aFolder & "\" & aFile)
+            Process.Start(AddonFolder(aFolder) & "\" & aFile)
         Catch ex As Exception
             MessageBox.Show("Please install an add-on before pressing this button")
         End Try
