@@ -54,9 +54,6 @@ Partial Public Class frmMain
         ElseIf NetworkCheck = False Then
             frmInternetload.ShowDialog()
         End If
-        ' Saved first, so the settings upgrade above is kept when Reload reads the stored values back.
-        My.Settings.Save()
-        My.Settings.Reload()
         'Autoupdate
         'Checks to see if the interval has elapsed since the last update check
         Dim nextCheckDue = My.Settings.LastUpdate + My.Settings.UpdateInterval
