@@ -230,6 +230,34 @@ Public Class UpdaterTests
         form.Close()
     End Sub
 
+    ' Files whose partial copies another program holds open fail, and the next file still lands.
+    <Fact>
+    Public Sub FilesThatCannotBeWrittenFailAndTheNextStillLands()
+        Settings(1)
+        Updates("one.txt", "2", "two.txt", "2", "three.txt", "2")
+        Made.AddRange({"_one.txt", "_two.txt"})
+        Using held1 As New FileStream(Path.Combine(Dir, "_one.txt"), FileMode.Create, FileAccess.ReadWrite, FileShare.None),
+              held2 As New FileStream(Path.Combine(Dir, "_two.txt"), FileMode.Create, FileAccess.ReadWrite, FileShare.None)
+            Dim form = Run(Function(f) f.updatesListview.Items.Count = 4 AndAlso f.updatesListview.Items(3).ImageIndex = 0)
+            Assert.Equal({1, 1}, {form.updatesListview.Items(1).ImageIndex, form.updatesListview.Items(2).ImageIndex})
+            Assert.True(Landed("three.txt"))
+            form.Close()
+        End Using
+    End Sub
+
+    ' The same downloader, stopped once by Cancel, downloads when asked again.
+    <Fact>
+    Public Sub ADownloadAfterACancelledOneRuns()
+        Updates("one.txt", "2")
+        Dim downloader As New RalveDor.pelvifen.http_downloader
+        downloader.DownloadURLitems.Add(Server.Url & "one.txt")
+        downloader.Cancel()
+        Assert.Throws(Of Exception)(Function() downloader.Download())
+        Assert.False(Landed("one.txt"))
+        Assert.True(downloader.Download())
+        Assert.True(Landed("one.txt"))
+    End Sub
+
     <Fact>
     Public Sub ClosingDuringADownloadCancelsTheRest()
         Settings(1)

@@ -93,6 +93,8 @@ Public Class http_downloader
                 streamResponse.Close()
                 httpResponse.Close()
             Catch ex
+                If streamFile Is Nothing = False Then streamFile.Close()
+                If httpResponse Is Nothing = False Then httpResponse.Close()
                 ' RaiseEvent
                 RaiseEvent DownloadFailed(DownloadUrlItem, Err.Description)
                 Application.DoEvents()
@@ -113,6 +115,7 @@ Public Class http_downloader
         Next
 
         If _Cancel = True Then
+            _Cancel = False
             Throw New Exception("Download cancelled")
         End If
         ' RaiseEvent
