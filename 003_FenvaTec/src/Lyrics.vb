@@ -130,7 +130,9 @@ Public Class SaveLyricThread
         End Set
     End Property
     ''' <summary>
-    ''' Retries Save with no delay or limit until it succeeds, and swallows every exception.
+    ''' While the file is in use (a plain IOException), retries Save every half second until it
+    ''' succeeds; any other failure, such as a removed or read-only file, ends the retries.
+    ''' Exceptions are swallowed.
     ''' </summary>
     Public Sub Save()
         Dim Trying As Boolean = True
@@ -139,7 +141,8 @@ Public Class SaveLyricThread
                 _Tag.Save()
                 Trying = False
             Catch ex As Exception
-                Trying = True
+                Trying = ex.GetType() Is GetType(IOException)
+                If Trying Then Thread.Sleep(500)
             End Try
         End While
     End Sub
@@ -161,7 +164,8 @@ Public Class ClearLyricThread
                 _Tag.Save()
                 Trying = False
             Catch ex As Exception
-                Trying = True
+                Trying = ex.GetType() Is GetType(IOException)
+                If Trying Then Thread.Sleep(500)
             End Try
         End While
     End Sub

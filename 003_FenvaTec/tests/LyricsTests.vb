@@ -127,6 +127,33 @@ Public Class LyricsTests
         Assert.True(Pump(Function() LyricsIn(name) IsNot Nothing))
         Assert.Equal(Harbour, LyricsIn(name).Replace(vbCrLf, vbLf))
     End Sub
+
+    ' A save that can never succeed, on a song removed since it was opened, ends; one that finds
+    ' the song in use waits between tries, and writes once it is free.
+    <Fact>
+    Public Sub ASaveEndsOnARemovedSongAndWaitsOutOneInUse()
+        Dim removed = TagLib.File.Create(Song(1))
+        File.Delete(removed.Name)
+        Dim save As New SaveLyricThread With {._Tag = removed}
+        Dim clear As New ClearLyricThread With {._Tag = removed}
+        For Each run In New ThreadStart() {AddressOf save.Save, AddressOf clear.Save}
+            Dim saving As New Thread(run) With {.IsBackground = True}
+            saving.Start()
+            Assert.True(saving.Join(5000))
+        Next
+        Dim name = Song(1)
+        Dim inUse As New SaveLyricThread With {._Tag = TagLib.File.Create(name)}
+        inUse._Tag.Tag.Lyrics = Harbour
+        Dim waiting As New Thread(AddressOf inUse.Save) With {.IsBackground = True}
+        Using held As New FileStream(name, FileMode.Open, FileAccess.Read, FileShare.None)
+            waiting.Start()
+            Dim cpu = Diagnostics.Process.GetCurrentProcess().TotalProcessorTime
+            Thread.Sleep(1000)
+            Assert.True(Diagnostics.Process.GetCurrentProcess().TotalProcessorTime - cpu < TimeSpan.FromSeconds(0.5))
+        End Using
+        Assert.True(waiting.Join(5000))
+        Assert.Equal(Harbour, LyricsIn(name).Replace(vbCrLf, vbLf))
+    End Sub
 End Class
 
 Public Class OfflineLyricsTests
